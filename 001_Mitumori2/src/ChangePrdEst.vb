@@ -561,7 +561,7 @@ Public Class ChangePrdEst
         Dim p As System.Diagnostics.Process
         ' The relative path is resolved from the process's current directory, not the folder of
         ' the executable. The shell opens the file with whatever program is associated with .pdf.
-        p = System.Diagnostics.Process.Start(".\Help\H15.pdf")
+        p = HelpStart(".\Help\H15.pdf")
     End Sub
 
     Private Sub btnHelp_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHelp.MouseHover

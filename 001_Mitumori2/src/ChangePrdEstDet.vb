@@ -1132,7 +1132,7 @@ Public Class ChangePrdEstDet
         ' folder. The PDF opens in whatever viewer is associated with .pdf.
         Dim p As System.Diagnostics.Process
         '処理するPDFファイル名は ".\Help" - カレントフォルダ下のHelpフォルダ内のH17.pdfファイル
-        p = System.Diagnostics.Process.Start(".\Help\H17.pdf")
+        p = HelpStart(".\Help\H17.pdf")
         '関連付けされたPDFビューワでPDFファイルが開く
     End Sub
 

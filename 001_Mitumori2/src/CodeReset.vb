@@ -41,7 +41,7 @@ Public Class CodeReset
         '
         Dim pr As System.Diagnostics.Process
         '
-        pr = System.Diagnostics.Process.Start(".\Help\H09.pdf")    'ヘルプ処理
+        pr = HelpStart(".\Help\H09.pdf")    'ヘルプ処理
         '
     End Sub
     '

@@ -14,7 +14,7 @@ Public Class CollectFiles
     Dim InpFlag As String = ""
     Private Sub btnHelp_Click(sender As System.Object, e As System.EventArgs) Handles btnHelp.Click
         ' The relative path is resolved against the current working directory.
-        System.Diagnostics.Process.Start(".\Help\H05.pdf")
+        HelpStart(".\Help\H05.pdf")
     End Sub
 
     Private Sub btnHelp_MouseHover(sender As System.Object, e As System.EventArgs) Handles btnHelp.MouseHover
@@ -158,7 +158,7 @@ Public Class CollectFiles
         ' Year, zero-padded month and zero-padded day are joined with "/", so the text is always
         ' 10 characters. CreateTable relies on that length when it cuts Mid(..., 1, 10) back out
         ' of the label.
-        Dim calcdate As String = Year(Today) & "/" & Strings.Right("0" & Month(Today), 2) & "/" & Strings.Right("0" & Day(Today), 2)
+        Dim calcdate As String = Year(Today) & "/" & Strings.Right("0" & Month(Today), 2) & "/" & Strings.Right("0" & Microsoft.VisualBasic.Day(Today), 2)
         cmd.CommandText = "Insert Into DataDate( DataDate, Class)  Values('" & calcdate & "', 'CAL');"
         cmd.ExecuteNonQuery()
 
@@ -528,69 +528,69 @@ Public Class CollectFiles
             ' FileInfo.Length throws FileNotFoundException if the file has gone since then.
             OldFileName = FilePathEX & "\" & lblWSName_01.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
         If lblExist_02.Text <> "無" And lblWSName_02.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_02.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
         If lblExist_03.Text <> "無" And lblWSName_03.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_03.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
         If lblExist_04.Text <> "無" And lblWSName_04.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_04.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
         If lblExist_05.Text <> "無" And lblWSName_05.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_05.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
         If lblExist_06.Text <> "無" And lblWSName_06.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_06.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
         If lblExist_07.Text <> "無" And lblWSName_07.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_07.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
         If lblExist_08.Text <> "無" And lblWSName_08.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_08.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
         If lblExist_09.Text <> "無" And lblWSName_09.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_09.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
         If lblExist_10.Text <> "無" And lblWSName_10.Text <> "" Then
             OldFileName = FilePathEX & "\" & lblWSName_10.Text
 
-            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(OldFileName)
+            Dim oFInfo As System.IO.FileInfo = New System.IO.FileInfo(WinPath(OldFileName))
             TotalByteCount = TotalByteCount + oFInfo.Length
         End If
 
@@ -688,7 +688,7 @@ Public Class CollectFiles
 
         '１．開くファイルのシート名の内容から明細行数を取得する
         'ワークブックオブジェクトにセット
-        xlsBook = xlsApp.Workbooks(Dir(FilePathEX & "\" & FileName))
+        xlsBook = xlsApp.Workbooks(Dir(WinPath(FilePathEX & "\" & FileName)))
 
         'ワークシートオブジェクトにセット
         xlsSheet = xlsBook.Worksheets(1)
@@ -994,7 +994,7 @@ Public Class CollectFiles
             lblExist_01.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 ' "無" is the exact text LoadSequence tests to skip a slot; the two must stay
                 ' identical.
                 lblExist_01.Text = "無"
@@ -1015,7 +1015,7 @@ Public Class CollectFiles
             lblExist_02.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_02.Text = "無"
                 lblExist_02.ForeColor = Color.Black
             Else
@@ -1034,7 +1034,7 @@ Public Class CollectFiles
             lblExist_03.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_03.Text = "無"
                 lblExist_03.ForeColor = Color.Black
             Else
@@ -1053,7 +1053,7 @@ Public Class CollectFiles
             lblExist_04.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_04.Text = "無"
                 lblExist_04.ForeColor = Color.Black
             Else
@@ -1071,7 +1071,7 @@ Public Class CollectFiles
             lblExist_05.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_05.Text = "無"
                 lblExist_05.ForeColor = Color.Black
             Else
@@ -1090,7 +1090,7 @@ Public Class CollectFiles
             lblExist_06.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_06.Text = "無"
                 lblExist_06.ForeColor = Color.Black
             Else
@@ -1109,7 +1109,7 @@ Public Class CollectFiles
             lblExist_07.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_07.Text = "無"
                 lblExist_07.ForeColor = Color.Black
             Else
@@ -1127,7 +1127,7 @@ Public Class CollectFiles
             lblExist_08.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_08.Text = "無"
                 lblExist_08.ForeColor = Color.Black
             Else
@@ -1146,7 +1146,7 @@ Public Class CollectFiles
             lblExist_09.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_09.Text = "無"
                 lblExist_09.ForeColor = Color.Black
             Else
@@ -1165,7 +1165,7 @@ Public Class CollectFiles
             lblExist_10.Visible = True
 
             'もし存在しなかったら
-            If Not System.IO.File.Exists(oldFileName) Then
+            If Not System.IO.File.Exists(WinPath(oldFileName)) Then
                 lblExist_10.Text = "無"
                 lblExist_10.ForeColor = Color.Black
             Else

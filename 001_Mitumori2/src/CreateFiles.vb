@@ -18,7 +18,7 @@ Public Class CreateFiles
     '----------------------------------------------------------------------
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles btnHelp.Click
         Dim obj As System.Diagnostics.Process
-        obj = System.Diagnostics.Process.Start(".\Help\H04.pdf")
+        obj = HelpStart(".\Help\H04.pdf")
     End Sub
     Private Sub btnHelp_MouseHover(ByVal sender As System.Object, ByVal e As EventArgs) Handles btnHelp.MouseHover
         lblExplanation.Text = "このページのヘルプを表示します。"

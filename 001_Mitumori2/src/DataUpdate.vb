@@ -85,9 +85,9 @@ Public Class DataUpdate
     ''' label texts.
     ''' </summary>
     Private Sub File_Check()
-        If Dir(FileLocation & "\" & "MEDIS" & "*" & ".txt") <> "" Then
+        If Dir(WinPath(FileLocation & "\" & "MEDIS" & "*" & ".txt")) <> "" Then
             lblJANName.ForeColor = System.Drawing.Color.Black
-            lblJANName.Text = Dir(FileLocation & "\" & "MEDIS" & "*" & ".txt")
+            lblJANName.Text = Dir(WinPath(FileLocation & "\" & "MEDIS" & "*" & ".txt"))
             lblLoad_Pac.Visible = True
         Else
             lblJANName.ForeColor = System.Drawing.Color.Red
@@ -96,36 +96,36 @@ Public Class DataUpdate
         End If
         ' "????????" holds the eight-digit date that NHI_Load_Process cuts out of the name.
         ' Suffixes _1 to _4 map to the 内用薬, 注射薬, 外用薬 and 歯科用薬剤 rows.
-        If Dir(FileLocation & "\" & "tp" & "????????" & "-01_1.xls") <> "" Then
+        If Dir(WinPath(FileLocation & "\" & "tp" & "????????" & "-01_1.xls")) <> "" Then
             lblNHI_Nai.ForeColor = System.Drawing.Color.Black
-            lblNHI_Nai.Text = Dir(FileLocation & "\" & "tp" & "????????" & "-01_1.xls")
+            lblNHI_Nai.Text = Dir(WinPath(FileLocation & "\" & "tp" & "????????" & "-01_1.xls"))
             lblLoad_Nai.Visible = True
         Else
             lblNHI_Nai.ForeColor = System.Drawing.Color.Red
             lblNHI_Nai.Text = "「薬価ファイル」がありません"
             lblLoad_Nai.Visible = False
         End If
-        If Dir(FileLocation & "\" & "tp" & "????????" & "-01_2.xls") <> "" Then
+        If Dir(WinPath(FileLocation & "\" & "tp" & "????????" & "-01_2.xls")) <> "" Then
             lblNHI_Inj.ForeColor = System.Drawing.Color.Black
-            lblNHI_Inj.Text = Dir(FileLocation & "\" & "tp" & "????????" & "-01_2.xls")
+            lblNHI_Inj.Text = Dir(WinPath(FileLocation & "\" & "tp" & "????????" & "-01_2.xls"))
             lblLoad_Inj.Visible = True
         Else
             lblNHI_Inj.ForeColor = System.Drawing.Color.Red
             lblNHI_Inj.Text = "「薬価ファイル」がありません"
             lblLoad_Inj.Visible = False
         End If
-        If Dir(FileLocation & "\" & "tp" & "????????" & "-01_3.xls") <> "" Then
+        If Dir(WinPath(FileLocation & "\" & "tp" & "????????" & "-01_3.xls")) <> "" Then
             lblNHI_Gai.ForeColor = System.Drawing.Color.Black
-            lblNHI_Gai.Text = Dir(FileLocation & "\" & "tp" & "????????" & "-01_3.xls")
+            lblNHI_Gai.Text = Dir(WinPath(FileLocation & "\" & "tp" & "????????" & "-01_3.xls"))
             lblLoad_Gai.Visible = True
         Else
             lblNHI_Gai.ForeColor = System.Drawing.Color.Red
             lblNHI_Gai.Text = "「薬価ファイル」がありません"
             lblLoad_Gai.Visible = False
         End If
-        If Dir(FileLocation & "\" & "tp" & "????????" & "-01_4.xls") <> "" Then
+        If Dir(WinPath(FileLocation & "\" & "tp" & "????????" & "-01_4.xls")) <> "" Then
             lblNHI_Shi.ForeColor = System.Drawing.Color.Black
-            lblNHI_Shi.Text = Dir(FileLocation & "\" & "tp" & "????????" & "-01_4.xls")
+            lblNHI_Shi.Text = Dir(WinPath(FileLocation & "\" & "tp" & "????????" & "-01_4.xls"))
             lblLoad_Shi.Visible = True
         Else
             lblNHI_Shi.ForeColor = System.Drawing.Color.Red
@@ -364,8 +364,8 @@ Public Class DataUpdate
         MEDIScsvFile = FileLocation & "\" & FileName
 
         ''ファイルのオープン      
-        FileOpen(1, MEDIScsvFile, OpenMode.Input)
-        Dim fi As New System.IO.FileInfo(MEDIScsvFile)
+        FileOpen(1, WinPath(MEDIScsvFile), OpenMode.Input)
+        Dim fi As New System.IO.FileInfo(WinPath(MEDIScsvFile))
         Dim filelength As Long
         filelength = fi.Length
         ' The bar maximum is the file size divided by 270, and its value is the line count.
@@ -1337,19 +1337,19 @@ Public Class DataUpdate
 
         Dim filelength As Long = 0
         If lblNHI_Nai.Text <> "「薬価ファイル」がありません" Then
-            Dim fi As New System.IO.FileInfo(FileLocation & "\" & lblNHI_Nai.Text)
+            Dim fi As New System.IO.FileInfo(WinPath(FileLocation & "\" & lblNHI_Nai.Text))
             filelength = filelength + fi.Length
         End If
         If lblNHI_Inj.Text <> "「薬価ファイル」がありません" Then
-            Dim fi As New System.IO.FileInfo(FileLocation & "\" & lblNHI_Inj.Text)
+            Dim fi As New System.IO.FileInfo(WinPath(FileLocation & "\" & lblNHI_Inj.Text))
             filelength = filelength + fi.Length
         End If
         If lblNHI_Gai.Text <> "「薬価ファイル」がありません" Then
-            Dim fi As New System.IO.FileInfo(FileLocation & "\" & lblNHI_Gai.Text)
+            Dim fi As New System.IO.FileInfo(WinPath(FileLocation & "\" & lblNHI_Gai.Text))
             filelength = filelength + fi.Length
         End If
         If lblNHI_Shi.Text <> "「薬価ファイル」がありません" Then
-            Dim fi As New System.IO.FileInfo(FileLocation & "\" & lblNHI_Shi.Text)
+            Dim fi As New System.IO.FileInfo(WinPath(FileLocation & "\" & lblNHI_Shi.Text))
             filelength = filelength + fi.Length
         End If
         pgbBar.Maximum = filelength
@@ -1500,7 +1500,7 @@ Public Class DataUpdate
         objEx = CreateObject("Excel.Application")
         objEx.Workbooks.Open(FileLocation & "\" & FileName, 0)
         ' Workbooks is indexed by the bare file name, which Dir returns without the folder.
-        objBook = objEx.Workbooks(Dir(FileLocation & "\" & FileName))
+        objBook = objEx.Workbooks(Dir(WinPath(FileLocation & "\" & FileName)))
         WorkSheet = objBook.Worksheets(1)
 
         strXLWorkSheet = WorkSheet.Name
@@ -1709,7 +1709,7 @@ Public Class DataUpdate
 
             objEx = CreateObject("Excel.Application")
             objEx.Workbooks.Open(SheetNo, 0)
-            objBook = objEx.Workbooks(Dir(SheetNo))
+            objBook = objEx.Workbooks(Dir(WinPath(SheetNo)))
             WorkSheet = objBook.Worksheets(ExcelSheet)
 
         Catch ex As Exception
@@ -2199,7 +2199,7 @@ Public Class DataUpdate
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Dim p As System.Diagnostics.Process
         ' The relative path is resolved against the process's current directory.
-        p = System.Diagnostics.Process.Start(".\Help\H02.pdf")
+        p = HelpStart(".\Help\H02.pdf")
     End Sub
 
     Private Sub btnHelp_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHelp.MouseHover

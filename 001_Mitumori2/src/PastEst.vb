@@ -129,7 +129,7 @@ Public Class PastEst
     Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelp.Click
         ' The relative path is resolved against the current working directory and opens with the
         ' program associated with PDF files.
-        System.Diagnostics.Process.Start(".\Help\H16.pdf")
+        HelpStart(".\Help\H16.pdf")
 
     End Sub
 

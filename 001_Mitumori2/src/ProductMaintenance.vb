@@ -49,7 +49,7 @@ Public Class ProductMaintenance
         Dim pjsProcess As System.Diagnostics.Process
         ' The relative path resolves against the process working directory, not the executable's
         ' folder.
-        pjsProcess = System.Diagnostics.Process.Start(".\Help\H10.pdf")
+        pjsProcess = HelpStart(".\Help\H10.pdf")
     End Sub
 
     Private Sub btnHelp_MouseHover(sender As Object, e As EventArgs) Handles btnHelp.MouseHover

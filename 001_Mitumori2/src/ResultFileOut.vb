@@ -1172,7 +1172,7 @@ Public Class ResultFileOut
 
         ' The relative path is resolved against the current working directory, and the PDF opens
         ' in its associated application.
-        hlp = System.Diagnostics.Process.Start(".\Help\H14.pdf")
+        hlp = HelpStart(".\Help\H14.pdf")
 
     End Sub
 

@@ -71,7 +71,7 @@ Public Class ResultList
 
         Dim parameters As New List(Of ReportParameter)
         ' Only the first ten characters of the calculation date label are passed.
-        parameters.Add(New ReportParameter("RepDateTime", Left(StartPage.lblCalcDate.Text, 10)))
+        parameters.Add(New ReportParameter("RepDateTime", Microsoft.VisualBasic.Left(StartPage.lblCalcDate.Text, 10)))
 
         ' Only filled slots send a WNxx parameter, so n stages send WN01 to WNn.
         If WSName(1) <> "" Then
@@ -169,7 +169,7 @@ Public Class ResultList
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         ' The relative path resolves against the current working directory.
-        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(".\Help\H13.pdf")
+        Dim p As System.Diagnostics.Process = HelpStart(".\Help\H13.pdf")
     End Sub
 
     Private Sub btnHelp_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.MouseHover

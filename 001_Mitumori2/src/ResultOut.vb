@@ -617,7 +617,7 @@ Public Class ResultOut
 
         ProdTaurus = Mid(ProductID1, 1, 8)
 
-        UpdDateStr = Year(UpdDateAfter).ToString + (Microsoft.VisualBasic.Right("0" + Month(UpdDateAfter).ToString, 2) + (Microsoft.VisualBasic.Right("0" + Day(UpdDateAfter).ToString, 2)))
+        UpdDateStr = Year(UpdDateAfter).ToString + (Microsoft.VisualBasic.Right("0" + Month(UpdDateAfter).ToString, 2) + (Microsoft.VisualBasic.Right("0" + Microsoft.VisualBasic.Day(UpdDateAfter).ToString, 2)))
 
         ChangeHex(CDbl(ProdTaurus + UpdDateStr))
         AlphaShift(Ret_Base16, 2, "O")

@@ -12,7 +12,7 @@ Public Class ResultSave
     Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelp.Click
 
         '関連付けされたプログラムでPDFを開く
-        System.Diagnostics.Process.Start(".\Help\H11.pdf")
+        HelpStart(".\Help\H11.pdf")
 
     End Sub
 

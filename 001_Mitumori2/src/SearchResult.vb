@@ -59,7 +59,7 @@ Public Class SearchResult
     ''' </summary>
     Private Sub btnHelp_Click(sender As System.Object, e As System.EventArgs) Handles btnHelp.Click
         'ヘルプ起動
-        Dim ps As System.Diagnostics.Process = System.Diagnostics.Process.Start(".\Help\H06.pdf")
+        Dim ps As System.Diagnostics.Process = HelpStart(".\Help\H06.pdf")
     End Sub
 
     ''' <summary>

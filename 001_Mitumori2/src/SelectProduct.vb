@@ -48,7 +48,7 @@ Public Class SelectProduct
 
         ' The relative path is resolved against the process working directory, and the PDF opens
         ' in whatever program is associated with that type.
-        System.Diagnostics.Process.Start(".\Help\H03.pdf")
+        HelpStart(".\Help\H03.pdf")
 
     End Sub
 
@@ -302,7 +302,7 @@ Public Class SelectProduct
 
         Dim FileAry(20) As String
         Dim FileVol(20) As Long
-        Dim FullDirInfo As New System.IO.DirectoryInfo(FileLocation)
+        Dim FullDirInfo As New System.IO.DirectoryInfo(WinPath(FileLocation))
         Dim DirFiles As System.IO.FileInfo
 
         Dim HaitaCheck As String
@@ -554,7 +554,7 @@ Public Class SelectProduct
             xlapp.Workbooks.Open(FileLocation & "\" & FileName, 0)
             ' Dir returns the bare file name, which is the key the opened workbook is listed under
             ' in Workbooks.
-            xlbook = xlapp.Workbooks(Dir(FileLocation & "\" & FileName))
+            xlbook = xlapp.Workbooks(Dir(WinPath(FileLocation & "\" & FileName)))
 
             xlsheet = xlbook.Worksheets(1)
 
@@ -738,7 +738,7 @@ Public Class SelectProduct
 
             xlapp = CreateObject("Excel.Application")
             xlapp.Workbooks.Open(TmpFilePath, 0)
-            xlbook = xlapp.Workbooks(Dir(TmpFilePath))
+            xlbook = xlapp.Workbooks(Dir(WinPath(TmpFilePath)))
             xlsheet = xlbook.Worksheets(1)
         Catch ex As Exception
             MsgBox("Excelがありません。")
@@ -1073,7 +1073,7 @@ Public Class SelectProduct
         ' Month and day are padded by prefixing "0" and taking the right two characters. Month 3
         ' gives "03", and month 11 gives "011", which becomes "11", so the result is always
         ' yyyy/MM/dd.
-        DateString = CStr(Year(Today)) + "/" + Strings.Right("0" + CStr(Month(Today)), 2) + "/" + Strings.Right("0" + CStr(Day(Today)), 2)
+        DateString = CStr(Year(Today)) + "/" + Strings.Right("0" + CStr(Month(Today)), 2) + "/" + Strings.Right("0" + CStr(Microsoft.VisualBasic.Day(Today)), 2)
 
         ' DateString holds only digits and slashes, so it can be placed inside the quotes
         ' directly.

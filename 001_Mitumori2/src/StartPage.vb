@@ -134,30 +134,30 @@ Public Class StartPage
 
     Private Sub FolderCheck()
 
-        If Not Directory.Exists("C:\Mitumori2") Then
-            Directory.CreateDirectory("C:\Mitumori2")
+        If Not Directory.Exists(WinPath("C:\Mitumori2")) Then
+            Directory.CreateDirectory(WinPath("C:\Mitumori2"))
         End If
-        If Not Directory.Exists("C:\Mitumori2\DB") Then
-            Directory.CreateDirectory("C:\Mitumori2\DB")
+        If Not Directory.Exists(WinPath("C:\Mitumori2\DB")) Then
+            Directory.CreateDirectory(WinPath("C:\Mitumori2\DB"))
         End If
-        If Not Directory.Exists("C:\Mitumori2\薬価包装データ") Then
-            Directory.CreateDirectory("C:\Mitumori2\薬価包装データ")
+        If Not Directory.Exists(WinPath("C:\Mitumori2\薬価包装データ")) Then
+            Directory.CreateDirectory(WinPath("C:\Mitumori2\薬価包装データ"))
         End If
-        If Not Directory.Exists("C:\Mitumori2\品目特定") Then
-            Directory.CreateDirectory("C:\Mitumori2\品目特定")
+        If Not Directory.Exists(WinPath("C:\Mitumori2\品目特定")) Then
+            Directory.CreateDirectory(WinPath("C:\Mitumori2\品目特定"))
         End If
-        If Not Directory.Exists("C:\Mitumori2\見積依頼") Then
-            Directory.CreateDirectory("C:\Mitumori2\見積依頼")
+        If Not Directory.Exists(WinPath("C:\Mitumori2\見積依頼")) Then
+            Directory.CreateDirectory(WinPath("C:\Mitumori2\見積依頼"))
         End If
-        If Not Directory.Exists("C:\Mitumori2\回収読込") Then
-            Directory.CreateDirectory("C:\Mitumori2\回収読込")
+        If Not Directory.Exists(WinPath("C:\Mitumori2\回収読込")) Then
+            Directory.CreateDirectory(WinPath("C:\Mitumori2\回収読込"))
         End If
-        If Not Directory.Exists("C:\Mitumori2\集計結果") Then
-            Directory.CreateDirectory("C:\Mitumori2\集計結果")
+        If Not Directory.Exists(WinPath("C:\Mitumori2\集計結果")) Then
+            Directory.CreateDirectory(WinPath("C:\Mitumori2\集計結果"))
         End If
 
-        If Not File.Exists("C:\Mitumori2\DB\Mitumori.accdb") Then
-            File.Copy(".\Mitumori.accdb", "C:\Mitumori2\DB\Mitumori.accdb", True)
+        If Not File.Exists(WinPath("C:\Mitumori2\DB\Mitumori.accdb")) Then
+            File.Copy(WinPath(".\Mitumori.accdb"), WinPath("C:\Mitumori2\DB\Mitumori.accdb"), True)
         End If
 
         Dim objCon As OleDb.OleDbConnection
@@ -361,7 +361,7 @@ Public Class StartPage
         Dim TempString As String = ""
         TempDate = CDate("#" & Mid(LimDate1, 9, 4) & "/" & Mid(LimDate1, 13, 2) & "/" & Mid(LimDate1, 15, 2) & "#")
         TempDate = DateAdd(DateInterval.Day, DateDiff(DateInterval.Day, PreDate, PostDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), TempDate)
-        TempString = Year(TempDate) & Microsoft.VisualBasic.Right("0" & Month(TempDate), 2) & Microsoft.VisualBasic.Right("0" & Day(TempDate), 2)
+        TempString = Year(TempDate) & Microsoft.VisualBasic.Right("0" & Month(TempDate), 2) & Microsoft.VisualBasic.Right("0" & Microsoft.VisualBasic.Day(TempDate), 2)
         ChangeHex(CDbl(Microsoft.VisualBasic.Left(ProductID1, 8) & TempString))
         AlphaShift(Ret_Base16, 2, "O")
         SaveSetting("Valratix", "Est", "Wklt", "Z" & Rec_Locate)
@@ -377,8 +377,8 @@ Public Class StartPage
         Dim WClock1 As Date
         WClock = Now
         WClock1 = DateAdd(DateInterval.Month, 1, WClock)
-        Dim ChToday As String = Year(WClock) & Microsoft.VisualBasic.Right("0" & Month(WClock), 2) & Microsoft.VisualBasic.Right("0" & Day(WClock), 2)
-        Dim ChTmp30 As String = Year(WClock1) & Microsoft.VisualBasic.Right("0" & Month(WClock1), 2) & Microsoft.VisualBasic.Right("0" & Day(WClock1), 2)
+        Dim ChToday As String = Year(WClock) & Microsoft.VisualBasic.Right("0" & Month(WClock), 2) & Microsoft.VisualBasic.Right("0" & Microsoft.VisualBasic.Day(WClock), 2)
+        Dim ChTmp30 As String = Year(WClock1) & Microsoft.VisualBasic.Right("0" & Month(WClock1), 2) & Microsoft.VisualBasic.Right("0" & Microsoft.VisualBasic.Day(WClock1), 2)
 
         Dim D1 As Date
         Dim D2 As Date
@@ -770,7 +770,7 @@ Public Class StartPage
         Temp(1) = Microsoft.VisualBasic.Left(Year(DataToday).ToString, 2)
         Temp(2) = Microsoft.VisualBasic.Right("0" & Microsoft.VisualBasic.Right(Year(DataToday).ToString, 2), 2)
         Temp(3) = Microsoft.VisualBasic.Right("0" & Month(DataToday).ToString, 2)
-        Temp(4) = Microsoft.VisualBasic.Right("0" & Day(DataToday).ToString, 2)
+        Temp(4) = Microsoft.VisualBasic.Right("0" & Microsoft.VisualBasic.Day(DataToday).ToString, 2)
         Temp(5) = Microsoft.VisualBasic.Right("0" & Hour(DataToday).ToString, 2)
         Temp(6) = Microsoft.VisualBasic.Right("0" & Minute(DataToday).ToString, 2)
         Temp(7) = Microsoft.VisualBasic.Right("0" & Second(DataToday).ToString, 2)

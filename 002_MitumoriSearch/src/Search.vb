@@ -26,17 +26,17 @@ Public Class Search
 
         ' The working copy under C:\Mitumori2\DB is created only when it is missing. An existing
         ' copy is kept as is.
-        If System.IO.Directory.Exists("C:\Mitumori2") = False Then
-            System.IO.Directory.CreateDirectory("C:\Mitumori2")
+        If System.IO.Directory.Exists(WinPath("C:\Mitumori2")) = False Then
+            System.IO.Directory.CreateDirectory(WinPath("C:\Mitumori2"))
         End If
-        If System.IO.Directory.Exists("C:\Mitumori2\DB") = False Then
-            System.IO.Directory.CreateDirectory("C:\Mitumori2\DB")
+        If System.IO.Directory.Exists(WinPath("C:\Mitumori2\DB")) = False Then
+            System.IO.Directory.CreateDirectory(WinPath("C:\Mitumori2\DB"))
 
         End If
-        If System.IO.File.Exists("C:\Mitumori2\DB\Mitumori_View.accdb") = False Then
+        If System.IO.File.Exists(WinPath("C:\Mitumori2\DB\Mitumori_View.accdb")) = False Then
             ' The relative path resolves against the current working directory, so the bundled
             ' Mitumori.accdb must be reachable from where the program is started.
-            System.IO.File.Copy(".\Mitumori.accdb", "C:\Mitumori2\DB\Mitumori_View.accdb", True)
+            System.IO.File.Copy(WinPath(".\Mitumori.accdb"), WinPath("C:\Mitumori2\DB\Mitumori_View.accdb"), True)
         End If
 
         ' Opening and then closing this connection checks that the ACE OLE DB provider and the
@@ -505,6 +505,6 @@ Public Class Search
         Dim pro As System.Diagnostics.Process
         ' The relative path resolves against the current working directory. The PDF opens in
         ' whatever program Windows has associated with .pdf files.
-        pro = System.Diagnostics.Process.Start(".\Help\H00.pdf")
+        pro = HelpStart(".\Help\H00.pdf")
     End Sub
 End Class
