@@ -1,0 +1,70 @@
+Imports System.Threading
+
+''' <summary>
+''' Test helper: runs each test body on one UI thread, as Mono's Windows Forms wants, and answers the
+''' message boxes the program raises, as a person would, by clicking the named button.
+''' </summary>
+Public Module Ui
+    Private uiThread As Thread
+    Private marshal As Control
+
+    Private Sub EnsureStarted()
+        If uiThread IsNot Nothing Then Return
+        Dim ready As New ManualResetEvent(False)
+        uiThread = New Thread(Sub()
+                                  marshal = New Control()
+                                  marshal.CreateControl()
+                                  Dim h As IntPtr = marshal.Handle
+                                  ready.Set()
+                                  Application.Run()
+                              End Sub)
+        uiThread.SetApartmentState(ApartmentState.STA)
+        uiThread.IsBackground = True
+        uiThread.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs body on the UI thread; answers each message box with the next of answers (or OK), and returns their texts.</summary>
+    Public Function Run(body As Action, ParamArray answers As String()) As List(Of String)
+        EnsureStarted()
+        Dim seen As New List(Of String)
+        Dim err As Exception = Nothing
+        marshal.Invoke(Sub()
+                           Dim pending As New Queue(Of String)(answers)
+                           Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+                           AddHandler timer.Tick, Sub() AnswerOpenBox(pending, seen)
+                           timer.Start()
+                           Try
+                               body()
+                           Catch ex As Exception
+                               err = ex
+                           Finally
+                               timer.Stop()
+                               timer.Dispose()
+                           End Try
+                       End Sub)
+        If err IsNot Nothing Then Throw New Exception(err.GetType().Name & ": " & err.Message & " (messages: " & String.Join(" | ", seen) & ")", err)
+        Return seen
+    End Function
+
+    Private Sub AnswerOpenBox(pending As Queue(Of String), seen As List(Of String))
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name <> "MessageBoxForm" Then Continue For
+            Dim textField = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            seen.Add(If(textField Is Nothing, f.Text, CStr(textField.GetValue(f))))
+            Dim answer As String = If(pending.Count > 0, pending.Dequeue(), "OK")
+            For Each c As Control In f.Controls
+                If TypeOf c Is Button AndAlso c.Text.Replace("&", "").StartsWith(answer, StringComparison.OrdinalIgnoreCase) Then
+                    CType(c, Button).PerformClick()
+                    Return
+                End If
+            Next
+            Throw New InvalidOperationException("no button " & answer & " on message box: " & seen(seen.Count - 1))
+        Next
+    End Sub
+
+    ''' <summary>Clicks a button of a form as a person would.</summary>
+    Public Sub Click(button As Button)
+        button.PerformClick()
+    End Sub
+End Module
