@@ -269,18 +269,22 @@ Public Class DataUpdate
                 pgbBar.Value = 0
                 ' The label holds the file name found by File_Check.
                 Call JAN_Load(lblJANName.Text)
-                Call CreatePrdMaster()
+                If ERR_Flag = "Bad" Then
+                    MsgBox("「" & lblJANName.Text & "」は「包装データ」のファイルではありません。読込を中止しました。")
+                Else
+                    Call CreatePrdMaster()
 
-                If StartPage.lblNhiDataDate.Text <> "読込まれていません。" Then
-                    Call AddNHI()
+                    If StartPage.lblNhiDataDate.Text <> "読込まれていません。" Then
+                        Call AddNHI()
+                    End If
+
+                    If StartPage.lblSelectPrd.Text <> "読込まれていません。" Then
+                        Call MitumoriList()
+                    End If
+
+
+                    MsgBox("「包装データ」読込完了")
                 End If
-
-                If StartPage.lblSelectPrd.Text <> "読込まれていません。" Then
-                    Call MitumoriList()
-                End If
-
-
-                MsgBox("「包装データ」読込完了")
 
                 ' Buttons are re-enabled directly here, without the expiry check that
                 ' LoadButtonCheck applies.
@@ -382,9 +386,6 @@ Public Class DataUpdate
         DBcnn1 = New System.Data.oleDb.oleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=C:\Mitumori2\DB\Mitumori.accdb")
         DBcnn1.Open()
         DBcmd1 = DBcnn1.CreateCommand()
-        ' MEDIS is emptied before the file is read, so every load is a full replacement.
-        DBcmd1.CommandText = "Delete from MEDIS"
-        DBcmd1.ExecuteNonQuery()
 
         ' Lines are read from file number 1; FileOpen and FileClose must use the same number.
         Do Until EOF(1)
@@ -1172,10 +1173,10 @@ Public Class DataUpdate
                     Pac_TotalNo = 0
                     Package1 = ""
                     Package2 = ""
-                    ' Scans right to left. A number is added only when a non-digit is met to its
-                    ' left after a "錠", so a number at the very start of Standard is never added.
-                    ' Example: "A10錠/B20錠" gives 20 + 10 = 30, while "10錠/20錠" gives 20. Package
-                    ' and Pac_Unit serve only as scan state here.
+                    ' Scans right to left. A number after a "錠" is added when a non-digit is met to
+                    ' its left or the scan reaches the start of Standard. Example: "A10錠/B20錠" and
+                    ' "10錠/20錠" both give 20 + 10 = 30. Package and Pac_Unit serve only as scan
+                    ' state here.
                     For i = Len(Standard) To 1 Step -1
                         If IsNumeric(strRange(i)) Then
                             Pac_shubetsu_old = "N"
@@ -1190,7 +1191,7 @@ Public Class DataUpdate
                                 Package1 = ""
                             End If
                         End If
-                        If Pac_shubetsu_old = "N" And Pac_Unit = "T" And Package = "S" Then
+                        If Pac_shubetsu_old = "N" And Pac_Unit = "T" And (Package = "S" Or i = 1) Then
                             Package2 = Package1
                             Pac_TotalNo = Pac_TotalNo + Package1
                             Package1 = ""
@@ -1232,6 +1233,10 @@ Public Class DataUpdate
 
             If iColNo = 0 Then
                 If firstarray(6) = "ＪＡＮコード" And firstarray(7) = "薬価基準収載医薬品コード" And firstarray(22) = "販売会社" Then
+                    ' MEDIS is emptied once the header shows a packaging file, so every load is a
+                    ' full replacement and a wrong file leaves it as it was.
+                    DBcmd1.CommandText = "Delete from MEDIS"
+                    DBcmd1.ExecuteNonQuery()
                 Else
                     ERR_Flag = "Bad"
                     Exit Do
@@ -1303,6 +1308,14 @@ Public Class DataUpdate
 
 
         Loop
+
+        ' A wrong header stops here, before the file's date is recorded.
+        If ERR_Flag = "Bad" Then
+            FileClose(1)
+            DBcmd1.Dispose()
+            DBcnn1.Close()
+            Exit Sub
+        End If
 
         ' Delete then insert keeps a single JAN row in DataDate.
         DBcmd1.CommandText = "DELETE FROM DataDate Where Class = 'JAN';"
