@@ -65,7 +65,10 @@ Namespace Global.Microsoft.Office.Interop.Excel
                 Dim cell As NPOI.SS.UserModel.ICell = GetCell(Row1, Col1, False)
                 If cell Is Nothing Then Return Nothing
                 Dim t As NPOI.SS.UserModel.CellType = cell.CellType
-                If t = NPOI.SS.UserModel.CellType.Formula Then t = cell.CachedFormulaResultType
+                If t = NPOI.SS.UserModel.CellType.Formula Then
+                    _sheet.Book.Evaluate(cell)
+                    t = cell.CachedFormulaResultType
+                End If
                 Select Case t
                     Case NPOI.SS.UserModel.CellType.Numeric
                         If NPOI.SS.UserModel.DateUtil.IsCellDateFormatted(cell) Then Return cell.DateCellValue
@@ -221,6 +224,13 @@ Namespace Global.Microsoft.Office.Interop.Excel
                     quoted = True
                 ElseIf text.StartsWith("=") AndAlso text.Length > 1 Then
                     cell.SetCellFormula(text.Substring(1))
+                    Dim x As NPOI.XSSF.UserModel.XSSFWorkbook = TryCast(_sheet.Book.Inner, NPOI.XSSF.UserModel.XSSFWorkbook)
+                    If x IsNot Nothing Then
+                        ' The file holds the formula as Excel writes it: "IF(AND(...),1-J3/I3,""-"")".
+                        Dim ew As NPOI.XSSF.UserModel.XSSFEvaluationWorkbook = NPOI.XSSF.UserModel.XSSFEvaluationWorkbook.Create(x)
+                        cell.SetCellFormula(NPOI.SS.Formula.FormulaRenderer.ToFormulaString(ew,
+                            NPOI.SS.Formula.FormulaParser.Parse(text.Substring(1), ew, NPOI.SS.Formula.FormulaType.Cell, x.GetSheetIndex(_sheet.Inner), cell.RowIndex)))
+                    End If
                 ElseIf System.Text.RegularExpressions.Regex.IsMatch(text, "[0-9]") AndAlso Double.TryParse(text,
                         System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands,
                         System.Globalization.CultureInfo.InvariantCulture, number) Then

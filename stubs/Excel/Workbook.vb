@@ -76,21 +76,23 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Sub
 
         Private Sub Calculate()
-            Dim ev As NPOI.SS.UserModel.IFormulaEvaluator = Inner.GetCreationHelper().CreateFormulaEvaluator()
             For s As Integer = 0 To Inner.NumberOfSheets - 1
                 Inner.GetSheetAt(s).ForceFormulaRecalculation = True
                 For Each row As NPOI.SS.UserModel.IRow In Inner.GetSheetAt(s)
                     For Each cell As NPOI.SS.UserModel.ICell In row
-                        If cell.CellType = NPOI.SS.UserModel.CellType.Formula Then
-                            Try
-                                ev.EvaluateFormulaCell(cell)
-                            Catch ex As Exception When TypeOf ex Is NotImplementedException OrElse TypeOf ex Is NPOI.SS.Formula.Eval.NotImplementedFunctionException
-                                ' A function NPOI can't compute keeps no value; Excel computes it on opening.
-                            End Try
-                        End If
+                        If cell.CellType = NPOI.SS.UserModel.CellType.Formula Then Evaluate(cell)
                     Next
                 Next
             Next
+        End Sub
+
+        ''' <summary>Stores the formula's current result in the cell, as Excel keeps it.</summary>
+        Friend Sub Evaluate(ByVal cell As NPOI.SS.UserModel.ICell)
+            Try
+                Inner.GetCreationHelper().CreateFormulaEvaluator().EvaluateFormulaCell(cell)
+            Catch ex As Exception When TypeOf ex Is NotImplementedException OrElse TypeOf ex Is NPOI.SS.Formula.Eval.NotImplementedFunctionException
+                ' A function NPOI can't compute keeps no value; Excel computes it on opening.
+            End Try
         End Sub
 
         ''' <summary>
