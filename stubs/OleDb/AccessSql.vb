@@ -420,27 +420,6 @@ Namespace Global.System.Data.OleDb
                 target = tableExpr.Find(Function(t) t.IsIdent).Text
             End If
             Dim types As List(Of String()) = conn.ColumnsOf(target)
-            Dim alias1 As String = "__jet_target"
-            Dim rename As Func(Of List(Of Tok), List(Of Tok)) =
-                Function(part)
-                    If lone IsNot Nothing Then Return part
-                    Dim r As New List(Of Tok)
-                    For i As Integer = 0 To part.Count - 1
-                        Dim t As Tok = part(i)
-                        If t.IsIdent AndAlso String.Equals(t.Text, target, StringComparison.OrdinalIgnoreCase) AndAlso Not (i > 0 AndAlso part(i - 1).IsOp(".")) Then
-                            If NextIsDot(part, i) Then
-                                r.Add(New Tok(K.Name, alias1))
-                            Else
-                                r.Add(New Tok(K.Name, t.Text))
-                                r.Add(New Tok(K.Word, "AS"))
-                                r.Add(New Tok(K.Name, alias1))
-                            End If
-                        Else
-                            r.Add(t)
-                        End If
-                    Next
-                    Return r
-                End Function
             Dim result As New List(Of Tok) From {toks(0), New Tok(K.Name, target), toks(setAt)}
             For a As Integer = 0 To assigns.Count - 1
                 Dim asg As List(Of Tok) = assigns(a)
@@ -452,26 +431,54 @@ Namespace Global.System.Data.OleDb
                 If a > 0 Then result.Add(New Tok(K.Op, ","))
                 result.Add(New Tok(K.Name, column.Text))
                 result.Add(asg(eq))
-                result.AddRange(Stored(rename(asg.GetRange(eq + 1, asg.Count - eq - 1)), TypeOf1(types, column.Text)))
+                result.AddRange(Stored(asg.GetRange(eq + 1, asg.Count - eq - 1), TypeOf1(types, column.Text)))
             Next
             If lone IsNot Nothing Then
                 If where >= 0 Then result.AddRange(toks.GetRange(where, toks.Count - where))
                 Return result
             End If
+            ' UPDATE A INNER JOIN B ON c ... : SQLite's UPDATE T ... FROM (the other tables) WHERE c AND ...
+            Dim tables As New List(Of Tok)
+            Dim conditions As New List(Of List(Of Tok))
+            Dim depth As Integer = 0
+            Dim cond As List(Of Tok) = Nothing
+            Dim condDepth As Integer = 0
+            For i As Integer = 0 To tableExpr.Count - 1
+                Dim t As Tok = tableExpr(i)
+                If t.IsOp("(") Then depth += 1
+                If t.IsOp(")") Then
+                    depth -= 1
+                    If cond IsNot Nothing AndAlso depth < condDepth Then cond = Nothing
+                End If
+                If cond IsNot Nothing AndAlso depth = condDepth AndAlso t.IsWord("INNER", "LEFT", "RIGHT", "JOIN") Then cond = Nothing
+                If t.IsWord("LEFT", "RIGHT", "OUTER") Then Throw New NotSupportedException("an UPDATE over an outer join")
+                If cond IsNot Nothing Then
+                    cond.Add(t)
+                ElseIf t.IsWord("ON") Then
+                    cond = New List(Of Tok)
+                    conditions.Add(cond)
+                    condDepth = depth
+                ElseIf t.IsIdent AndAlso (i = 0 OrElse tableExpr(i - 1).IsOp("(") OrElse tableExpr(i - 1).IsWord("JOIN")) Then
+                    tables.Add(t)
+                End If
+            Next
+            Dim others As List(Of Tok) = tables.FindAll(Function(t) Not String.Equals(t.Text, target, StringComparison.OrdinalIgnoreCase))
             result.Add(New Tok(K.Word, "FROM"))
-            result.AddRange(rename(tableExpr))
+            For i As Integer = 0 To others.Count - 1
+                If i > 0 Then result.Add(New Tok(K.Op, ","))
+                result.Add(others(i))
+            Next
             result.Add(New Tok(K.Word, "WHERE"))
-            result.Add(New Tok(K.Name, alias1))
-            result.Add(New Tok(K.Op, "."))
-            result.Add(New Tok(K.Word, "rowid"))
-            result.Add(New Tok(K.Op, "="))
-            result.Add(New Tok(K.Name, target))
-            result.Add(New Tok(K.Op, "."))
-            result.Add(New Tok(K.Word, "rowid"))
+            For i As Integer = 0 To conditions.Count - 1
+                If i > 0 Then result.Add(New Tok(K.Word, "AND"))
+                result.Add(New Tok(K.Op, "("))
+                result.AddRange(conditions(i))
+                result.Add(New Tok(K.Op, ")"))
+            Next
             If where >= 0 Then
                 result.Add(New Tok(K.Word, "AND"))
                 result.Add(New Tok(K.Op, "("))
-                result.AddRange(rename(toks.GetRange(where + 1, toks.Count - where - 1)))
+                result.AddRange(toks.GetRange(where + 1, toks.Count - where - 1))
                 result.Add(New Tok(K.Op, ")"))
             End If
             Return result
