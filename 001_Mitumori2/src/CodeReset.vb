@@ -77,18 +77,18 @@ Public Class CodeReset
         Call CreateID(DateTime, 2)
         ' SaveSetting writes under the current user's VB and VBA Program Settings key, so the
         ' reset only affects this Windows user.
-        SaveSetting("Magte", "Est", "Iste", RetPrdID)
+        SaveSetting("Valratix", "Est", "Iste", RetPrdID)
         ProductID1 = RetPrdID
         '
         'レジストリへの保存作業
         Call ChangeHex(DateToday & DateLimit)
         Call AlphaShift(Ret_Base16, 2, "O")
-        SaveSetting("Magte", "Est", "Wklt", "Z" & Rec_Locate)      '利用期限の更新
+        SaveSetting("Valratix", "Est", "Wklt", "Z" & Rec_Locate)      '利用期限の更新
         LimDate1 = "Z" & Rec_Locate
         '
         Call ChangeHex(DateToday & DateToday)
         Call AlphaShift(Ret_Base16, 3, "D")
-        SaveSetting("Magte", "Est", "Rcdt", "R" & Rec_Locate)      '前回有効日保存
+        SaveSetting("Valratix", "Est", "Rcdt", "R" & Rec_Locate)      '前回有効日保存
         RctDate1 = "R" & Rec_Locate
         '
         'コンピュータ名の入力
@@ -97,9 +97,9 @@ Public Class CodeReset
         ' TempFlag must be numeric text or CDbl throws; the caller passes "0", which gives the
         ' "X0" prefix.
         If CDbl(TempFlag) = 1 Then
-            SaveSetting("Magte", "Est", "Hnst", "X1" & Kapa & Ret_HostName)
+            SaveSetting("Valratix", "Est", "Hnst", "X1" & Kapa & Ret_HostName)
         Else
-            SaveSetting("Magte", "Est", "Hnst", "X0" & Kapa & Ret_HostName)
+            SaveSetting("Valratix", "Est", "Hnst", "X0" & Kapa & Ret_HostName)
         End If
         '
     End Sub
