@@ -93,8 +93,14 @@ Namespace Global.Microsoft.Office.Interop.Excel
         ''' </summary>
         Friend Shared Function MapPath(ByVal path As String) As String
             If _winPath Is Nothing Then
-                For Each t As Type In GetType(Workbooks).Assembly.GetTypes()
-                    If t.Name = "PathMap" Then _winPath = t.GetMethod("WinPath")
+                Dim types() As Type
+                Try
+                    types = GetType(Workbooks).Assembly.GetTypes()
+                Catch ex As System.Reflection.ReflectionTypeLoadException
+                    types = ex.Types ' the program's types that did load (PathMap needs nothing else)
+                End Try
+                For Each t As Type In types
+                    If t IsNot Nothing AndAlso t.Name = "PathMap" Then _winPath = t.GetMethod("WinPath")
                 Next
             End If
             Return CStr(_winPath.Invoke(Nothing, New Object() {path}))
