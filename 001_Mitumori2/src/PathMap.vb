@@ -1,9 +1,11 @@
 Option Strict On
 
+Namespace Global
+
 ''' <summary>
 ''' Turns the Windows paths the program names (C:\Mitumori2\..., .\Help\...) into this machine's:
 ''' unchanged on Windows; elsewhere "\" becomes "/" and a drive root becomes the user's home folder.
-''' Used by both programs and by the stand-ins under stubs/.
+''' Used by both programs and by the stand-ins under stubs/ (hence the global namespace).
 ''' </summary>
 Friend Module PathMap
 
@@ -22,3 +24,5 @@ Friend Module PathMap
         Return System.Diagnostics.Process.Start("xdg-open", """" & WinPath(path) & """")
     End Function
 End Module
+
+End Namespace

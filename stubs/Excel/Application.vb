@@ -52,7 +52,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         ''' <summary>Opens an .xls or .xlsx file (UpdateLinks has no meaning without links).</summary>
         Public Function Open(ByVal Filename As String, Optional ByVal UpdateLinks As Object = Nothing) As Workbook
-            Dim path As String = System.IO.Path.GetFullPath(MapPath(Filename))
+            Dim path As String = System.IO.Path.GetFullPath(WinPath(Filename))
             Dim wb As NPOI.SS.UserModel.IWorkbook
             Using fs As New System.IO.FileStream(path, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
                 wb = NPOI.SS.UserModel.WorkbookFactory.Create(fs)
@@ -84,26 +84,5 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Friend Sub CloseAll()
             _books.Clear()
         End Sub
-
-        Private Shared _winPath As System.Reflection.MethodInfo
-
-        ''' <summary>
-        ''' The program's WinPath (PathMap.vb). It sits in the root namespace of whichever program
-        ''' compiles this file, which code under Global.* can't name, so it is found by its module.
-        ''' </summary>
-        Friend Shared Function MapPath(ByVal path As String) As String
-            If _winPath Is Nothing Then
-                Dim types() As Type
-                Try
-                    types = GetType(Workbooks).Assembly.GetTypes()
-                Catch ex As System.Reflection.ReflectionTypeLoadException
-                    types = ex.Types ' the program's types that did load (PathMap needs nothing else)
-                End Try
-                For Each t As Type In types
-                    If t IsNot Nothing AndAlso t.Name = "PathMap" Then _winPath = t.GetMethod("WinPath")
-                Next
-            End If
-            Return CStr(_winPath.Invoke(Nothing, New Object() {path}))
-        End Function
     End Class
 End Namespace

@@ -56,7 +56,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
             If Given(FileFormat) AndAlso (CInt(FileFormat) = XlFileFormat.xlOpenXMLWorkbook) <> isXlsx Then
                 Throw New NotSupportedException("The Excel stand-in saves a workbook only in the format it was made or opened in.")
             End If
-            Dim path As String = System.IO.Path.GetFullPath(Workbooks.MapPath(CStr(Filename)))
+            Dim path As String = System.IO.Path.GetFullPath(WinPath(CStr(Filename)))
             Dim ext As String = If(isXlsx, ".xlsx", ".xls")
             If Not path.EndsWith(ext, StringComparison.OrdinalIgnoreCase) Then path &= ext
             If System.IO.File.Exists(path) AndAlso _app.DisplayAlerts Then
