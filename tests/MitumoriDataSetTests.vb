@@ -1,0 +1,36 @@
+''' <summary>The program's typed DataSet MitumoriDataSet over its database (issue 6).</summary>
+Public Class MitumoriDataSetTests
+
+    <Fact>
+    Public Sub FillThroughOleDbGivesTypedRowsWithTheStoredValues()
+        Dim ds As New Mitumori2.MitumoriDataSet()
+        Using cnt As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=C:\Mitumori2\DB\Mitumori.accdb")
+            cnt.Open()
+            Dim del As New OleDb.OleDbCommand("DELETE FROM SaveEstimatePrice WHERE SaveCode = ?", cnt)
+            del.Parameters.AddWithValue("@SaveCode", "S09999")
+            del.ExecuteNonQuery()
+            Dim ins As New OleDb.OleDbCommand("INSERT INTO SaveEstimatePrice (WS_Code, HOT_Code, Pac_TotalNo, EstimatePrice, [Rank], ProfitRatio, SaveCode) VALUES (?, ?, ?, ?, ?, ?, ?)", cnt)
+            ins.Parameters.AddWithValue("@WS_Code", "W01")
+            ins.Parameters.AddWithValue("@HOT_Code", "1234567010101")
+            ins.Parameters.AddWithValue("@Pac_TotalNo", 100.5)
+            ins.Parameters.AddWithValue("@EstimatePrice", 12345)
+            ins.Parameters.AddWithValue("@Rank", 2)
+            ins.Parameters.AddWithValue("@ProfitRatio", 0.125)
+            ins.Parameters.AddWithValue("@SaveCode", "S09999")
+            ins.ExecuteNonQuery()
+            Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM SaveEstimatePrice WHERE SaveCode = 'S09999'", cnt)
+            da.Fill(ds.SaveEstimatePrice)
+        End Using
+
+        Assert.Equal(19, ds.Tables.Count)
+        Dim row As Mitumori2.MitumoriDataSet.SaveEstimatePriceRow = Assert.Single(ds.SaveEstimatePrice)
+        Assert.Equal("W01", row.WS_Code)
+        Assert.Equal("1234567010101", row.HOT_Code)
+        Assert.Equal(100.5, row.Pac_TotalNo)
+        Assert.Equal(12345, row.EstimatePrice)
+        Assert.Equal(CShort(2), row.Rank)
+        Assert.Equal(0.125, row.ProfitRatio)
+        Assert.Equal("S09999", row.SaveCode)
+        Assert.True(row.IsNHINull())
+    End Sub
+End Class
