@@ -4329,6 +4329,9 @@ Partial Public Class MitumoriDataSet
         End Sub
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
     Partial Public Class EstimatePrice_TEMPRow
         Inherits Global.System.Data.DataRow
         
@@ -4340,6 +4343,9 @@ Partial Public Class MitumoriDataSet
         End Sub
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
     Partial Public Class NHIRow
         Inherits Global.System.Data.DataRow
         
@@ -4351,6 +4357,9 @@ Partial Public Class MitumoriDataSet
         End Sub
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
     Partial Public Class SaveCrossCalcRow
         Inherits Global.System.Data.DataRow
         
