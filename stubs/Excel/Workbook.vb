@@ -56,7 +56,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
             If Given(FileFormat) AndAlso (CInt(FileFormat) = XlFileFormat.xlOpenXMLWorkbook) <> isXlsx Then
                 Throw New NotSupportedException("The Excel stand-in saves a workbook only in the format it was made or opened in.")
             End If
-            Dim path As String = System.IO.Path.GetFullPath(Workbooks.MapPath(CStr(Filename)))
+            Dim path As String = System.IO.Path.GetFullPath(WinPath(CStr(Filename)))
             Dim ext As String = If(isXlsx, ".xlsx", ".xls")
             If Not path.EndsWith(ext, StringComparison.OrdinalIgnoreCase) Then path &= ext
             If System.IO.File.Exists(path) AndAlso _app.DisplayAlerts Then
@@ -76,21 +76,23 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Sub
 
         Private Sub Calculate()
-            Dim ev As NPOI.SS.UserModel.IFormulaEvaluator = Inner.GetCreationHelper().CreateFormulaEvaluator()
             For s As Integer = 0 To Inner.NumberOfSheets - 1
                 Inner.GetSheetAt(s).ForceFormulaRecalculation = True
                 For Each row As NPOI.SS.UserModel.IRow In Inner.GetSheetAt(s)
                     For Each cell As NPOI.SS.UserModel.ICell In row
-                        If cell.CellType = NPOI.SS.UserModel.CellType.Formula Then
-                            Try
-                                ev.EvaluateFormulaCell(cell)
-                            Catch ex As Exception When TypeOf ex Is NotImplementedException OrElse TypeOf ex Is NPOI.SS.Formula.Eval.NotImplementedFunctionException
-                                ' A function NPOI can't compute keeps no value; Excel computes it on opening.
-                            End Try
-                        End If
+                        If cell.CellType = NPOI.SS.UserModel.CellType.Formula Then Evaluate(cell)
                     Next
                 Next
             Next
+        End Sub
+
+        ''' <summary>Stores the formula's current result in the cell, as Excel keeps it.</summary>
+        Friend Sub Evaluate(ByVal cell As NPOI.SS.UserModel.ICell)
+            Try
+                Inner.GetCreationHelper().CreateFormulaEvaluator().EvaluateFormulaCell(cell)
+            Catch ex As Exception When TypeOf ex Is NotImplementedException OrElse TypeOf ex Is NPOI.SS.Formula.Eval.NotImplementedFunctionException
+                ' A function NPOI can't compute keeps no value; Excel computes it on opening.
+            End Try
         End Sub
 
         ''' <summary>
