@@ -4,7 +4,8 @@ Option Strict On
 ' send into SQLite SQL with Jet's results: [T]![C] and bracketed names, True/False as -1/0, "&" joining
 ' text with Null as "", "/" dividing as Double, constants in GROUP BY, DELETE T.col FROM(T), qualified
 ' SET targets, UPDATE A INNER JOIN B ON ... SET ... (either table updated), and values stored into
-' Long/Integer/Yes-No columns converted as Access does (JetFunctions).
+' Long/Integer/Yes-No columns converted as Access does (JetFunctions); text is stored without trailing
+' spaces, which Access's comparisons ignore.
 
 Imports System.Text
 
@@ -547,7 +548,16 @@ Namespace Global.System.Data.OleDb
         ''' <summary>A value stored into a column of the given type, converted as Access stores it.</summary>
         Private Function Stored(expr As List(Of Tok), type As String) As List(Of Tok)
             Dim fn As String
-            If type = "INT" OrElse type = "SMALLINT" Then
+            If type.StartsWith("TEXT") Then
+                ' Stored without trailing spaces: Access compares text ignoring them, and SQLite's joins
+                ' (automatic index with Bloom filter) would not match them under a collation that does.
+                Dim t As New List(Of Tok) From {New Tok(K.Word, "rtrim"), New Tok(K.Op, "(")}
+                t.AddRange(expr)
+                t.Add(New Tok(K.Op, ","))
+                t.Add(New Tok(K.Str, " "))
+                t.Add(New Tok(K.Op, ")"))
+                Return t
+            ElseIf type = "INT" OrElse type = "SMALLINT" Then
                 fn = "JETLONG"
             ElseIf type = "YESNO" Then
                 fn = "JETBOOL"

@@ -51,7 +51,7 @@ Namespace Global.System.Data.OleDb
             props.TryGetValue("data source", source)
             props.TryGetValue("extended properties", extended)
             If String.IsNullOrWhiteSpace(source) Then Throw New OleDbException("No Data Source was given.")
-            SourcePath = MapPath(source.Trim())
+            SourcePath = WinPath(source.Trim())
             Dim ext As String = If(extended, "").ToLowerInvariant()
             Dim hdr As String = Nothing
             If props.TryGetValue("hdr", hdr) Then HasHeader = Not hdr.Trim().Equals("no", StringComparison.OrdinalIgnoreCase)
@@ -89,21 +89,6 @@ Namespace Global.System.Data.OleDb
                 Throw New OleDbException("Unrecognized database format '" & source & "'.", ex)
             End Try
         End Sub
-
-        Private Shared winPath As Reflection.MethodInfo
-
-        ''' <summary>
-        ''' The program's WinPath (PathMap.vb). It sits in the root namespace of whichever program compiles
-        ''' this file, which code under Global.System can't name, so it is found by its module.
-        ''' </summary>
-        Friend Shared Function MapPath(path As String) As String
-            If winPath Is Nothing Then
-                For Each t As Type In GetType(OleDbConnection).Assembly.GetTypes()
-                    If t.Name = "PathMap" Then winPath = t.GetMethod("WinPath")
-                Next
-            End If
-            Return CStr(winPath.Invoke(Nothing, New Object() {path}))
-        End Function
 
         Public Sub Close()
             If Sqlite IsNot Nothing Then
@@ -231,6 +216,8 @@ Namespace Global.System.Data.OleDb
                 Dim v As Object = p.Value
                 If v Is Nothing Then v = DBNull.Value
                 If TypeOf v Is Boolean Then v = If(CBool(v), -1, 0)
+                ' Text is stored and compared without trailing spaces (AccessSql).
+                If TypeOf v Is String Then v = CStr(v).TrimEnd(" "c)
                 cmd.Parameters.Add(New SqliteParameter With {.Value = v})
             Next
             Return cmd
