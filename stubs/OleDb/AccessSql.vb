@@ -62,7 +62,7 @@ Namespace Global.System.Data.OleDb
                 FileTables.Prepare(sql, conn)
                 If conn.Kind = OleDbSourceKind.TextFolder Then
                     ' Jet's text driver takes the file name, dots and all, as the table name.
-                    For i As Integer = 0 To toks.Count - 1
+                    For i As Integer = toks.Count - 1 To 0 Step -1
                         If toks(i).IsWord("FROM") Then
                             Dim j As Integer = i + 1
                             Dim name As New StringBuilder()
