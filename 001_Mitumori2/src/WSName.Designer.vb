@@ -57,7 +57,7 @@ Partial Class WSName
         'btnHelp
         '
         Me.btnHelp.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.btnHelp.Location = New System.Drawing.Point(923, 26)
+        Me.btnHelp.Location = New System.Drawing.Point(800, 26)
         Me.btnHelp.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.btnHelp.Name = "btnHelp"
         Me.btnHelp.Size = New System.Drawing.Size(325, 68)
@@ -68,7 +68,7 @@ Partial Class WSName
         'btnBack
         '
         Me.btnBack.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.btnBack.Location = New System.Drawing.Point(1161, 140)
+        Me.btnBack.Location = New System.Drawing.Point(880, 140)
         Me.btnBack.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.btnBack.Name = "btnBack"
         Me.btnBack.Size = New System.Drawing.Size(243, 70)
@@ -81,7 +81,7 @@ Partial Class WSName
         Me.lblExplanation.AutoSize = True
         Me.lblExplanation.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblExplanation.ForeColor = System.Drawing.Color.Blue
-        Me.lblExplanation.Location = New System.Drawing.Point(709, 250)
+        Me.lblExplanation.Location = New System.Drawing.Point(80, 110)
         Me.lblExplanation.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblExplanation.Name = "lblExplanation"
         Me.lblExplanation.Size = New System.Drawing.Size(247, 24)
@@ -102,7 +102,7 @@ Partial Class WSName
         'lblPhName
         '
         Me.lblPhName.AutoSize = True
-        Me.lblPhName.Location = New System.Drawing.Point(80, 206)
+        Me.lblPhName.Location = New System.Drawing.Point(80, 176)
         Me.lblPhName.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblPhName.Name = "lblPhName"
         Me.lblPhName.Size = New System.Drawing.Size(190, 24)
@@ -111,17 +111,17 @@ Partial Class WSName
         '
         'txtPhName
         '
-        Me.txtPhName.Location = New System.Drawing.Point(300, 200)
+        Me.txtPhName.Location = New System.Drawing.Point(300, 170)
         Me.txtPhName.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtPhName.MaxLength = 50
         Me.txtPhName.Name = "txtPhName"
-        Me.txtPhName.Size = New System.Drawing.Size(500, 31)
+        Me.txtPhName.Size = New System.Drawing.Size(460, 31)
         Me.txtPhName.TabIndex = 0
         '
         'lblWSName_01
         '
         Me.lblWSName_01.AutoSize = True
-        Me.lblWSName_01.Location = New System.Drawing.Point(80, 306)
+        Me.lblWSName_01.Location = New System.Drawing.Point(80, 246)
         Me.lblWSName_01.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_01.Name = "lblWSName_01"
         Me.lblWSName_01.Size = New System.Drawing.Size(130, 24)
@@ -130,17 +130,17 @@ Partial Class WSName
         '
         'txtWSName_01
         '
-        Me.txtWSName_01.Location = New System.Drawing.Point(300, 300)
+        Me.txtWSName_01.Location = New System.Drawing.Point(300, 240)
         Me.txtWSName_01.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_01.MaxLength = 50
         Me.txtWSName_01.Name = "txtWSName_01"
-        Me.txtWSName_01.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_01.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_01.TabIndex = 1
         '
         'lblWSName_02
         '
         Me.lblWSName_02.AutoSize = True
-        Me.lblWSName_02.Location = New System.Drawing.Point(80, 358)
+        Me.lblWSName_02.Location = New System.Drawing.Point(80, 290)
         Me.lblWSName_02.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_02.Name = "lblWSName_02"
         Me.lblWSName_02.Size = New System.Drawing.Size(130, 24)
@@ -149,17 +149,17 @@ Partial Class WSName
         '
         'txtWSName_02
         '
-        Me.txtWSName_02.Location = New System.Drawing.Point(300, 352)
+        Me.txtWSName_02.Location = New System.Drawing.Point(300, 284)
         Me.txtWSName_02.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_02.MaxLength = 50
         Me.txtWSName_02.Name = "txtWSName_02"
-        Me.txtWSName_02.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_02.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_02.TabIndex = 2
         '
         'lblWSName_03
         '
         Me.lblWSName_03.AutoSize = True
-        Me.lblWSName_03.Location = New System.Drawing.Point(80, 410)
+        Me.lblWSName_03.Location = New System.Drawing.Point(80, 334)
         Me.lblWSName_03.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_03.Name = "lblWSName_03"
         Me.lblWSName_03.Size = New System.Drawing.Size(130, 24)
@@ -168,17 +168,17 @@ Partial Class WSName
         '
         'txtWSName_03
         '
-        Me.txtWSName_03.Location = New System.Drawing.Point(300, 404)
+        Me.txtWSName_03.Location = New System.Drawing.Point(300, 328)
         Me.txtWSName_03.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_03.MaxLength = 50
         Me.txtWSName_03.Name = "txtWSName_03"
-        Me.txtWSName_03.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_03.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_03.TabIndex = 3
         '
         'lblWSName_04
         '
         Me.lblWSName_04.AutoSize = True
-        Me.lblWSName_04.Location = New System.Drawing.Point(80, 462)
+        Me.lblWSName_04.Location = New System.Drawing.Point(80, 378)
         Me.lblWSName_04.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_04.Name = "lblWSName_04"
         Me.lblWSName_04.Size = New System.Drawing.Size(130, 24)
@@ -187,17 +187,17 @@ Partial Class WSName
         '
         'txtWSName_04
         '
-        Me.txtWSName_04.Location = New System.Drawing.Point(300, 456)
+        Me.txtWSName_04.Location = New System.Drawing.Point(300, 372)
         Me.txtWSName_04.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_04.MaxLength = 50
         Me.txtWSName_04.Name = "txtWSName_04"
-        Me.txtWSName_04.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_04.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_04.TabIndex = 4
         '
         'lblWSName_05
         '
         Me.lblWSName_05.AutoSize = True
-        Me.lblWSName_05.Location = New System.Drawing.Point(80, 514)
+        Me.lblWSName_05.Location = New System.Drawing.Point(80, 422)
         Me.lblWSName_05.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_05.Name = "lblWSName_05"
         Me.lblWSName_05.Size = New System.Drawing.Size(130, 24)
@@ -206,17 +206,17 @@ Partial Class WSName
         '
         'txtWSName_05
         '
-        Me.txtWSName_05.Location = New System.Drawing.Point(300, 508)
+        Me.txtWSName_05.Location = New System.Drawing.Point(300, 416)
         Me.txtWSName_05.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_05.MaxLength = 50
         Me.txtWSName_05.Name = "txtWSName_05"
-        Me.txtWSName_05.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_05.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_05.TabIndex = 5
         '
         'lblWSName_06
         '
         Me.lblWSName_06.AutoSize = True
-        Me.lblWSName_06.Location = New System.Drawing.Point(80, 566)
+        Me.lblWSName_06.Location = New System.Drawing.Point(80, 466)
         Me.lblWSName_06.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_06.Name = "lblWSName_06"
         Me.lblWSName_06.Size = New System.Drawing.Size(130, 24)
@@ -225,17 +225,17 @@ Partial Class WSName
         '
         'txtWSName_06
         '
-        Me.txtWSName_06.Location = New System.Drawing.Point(300, 560)
+        Me.txtWSName_06.Location = New System.Drawing.Point(300, 460)
         Me.txtWSName_06.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_06.MaxLength = 50
         Me.txtWSName_06.Name = "txtWSName_06"
-        Me.txtWSName_06.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_06.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_06.TabIndex = 6
         '
         'lblWSName_07
         '
         Me.lblWSName_07.AutoSize = True
-        Me.lblWSName_07.Location = New System.Drawing.Point(80, 618)
+        Me.lblWSName_07.Location = New System.Drawing.Point(80, 510)
         Me.lblWSName_07.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_07.Name = "lblWSName_07"
         Me.lblWSName_07.Size = New System.Drawing.Size(130, 24)
@@ -244,17 +244,17 @@ Partial Class WSName
         '
         'txtWSName_07
         '
-        Me.txtWSName_07.Location = New System.Drawing.Point(300, 612)
+        Me.txtWSName_07.Location = New System.Drawing.Point(300, 504)
         Me.txtWSName_07.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_07.MaxLength = 50
         Me.txtWSName_07.Name = "txtWSName_07"
-        Me.txtWSName_07.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_07.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_07.TabIndex = 7
         '
         'lblWSName_08
         '
         Me.lblWSName_08.AutoSize = True
-        Me.lblWSName_08.Location = New System.Drawing.Point(80, 670)
+        Me.lblWSName_08.Location = New System.Drawing.Point(80, 554)
         Me.lblWSName_08.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_08.Name = "lblWSName_08"
         Me.lblWSName_08.Size = New System.Drawing.Size(130, 24)
@@ -263,17 +263,17 @@ Partial Class WSName
         '
         'txtWSName_08
         '
-        Me.txtWSName_08.Location = New System.Drawing.Point(300, 664)
+        Me.txtWSName_08.Location = New System.Drawing.Point(300, 548)
         Me.txtWSName_08.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_08.MaxLength = 50
         Me.txtWSName_08.Name = "txtWSName_08"
-        Me.txtWSName_08.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_08.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_08.TabIndex = 8
         '
         'lblWSName_09
         '
         Me.lblWSName_09.AutoSize = True
-        Me.lblWSName_09.Location = New System.Drawing.Point(80, 722)
+        Me.lblWSName_09.Location = New System.Drawing.Point(80, 598)
         Me.lblWSName_09.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_09.Name = "lblWSName_09"
         Me.lblWSName_09.Size = New System.Drawing.Size(130, 24)
@@ -282,17 +282,17 @@ Partial Class WSName
         '
         'txtWSName_09
         '
-        Me.txtWSName_09.Location = New System.Drawing.Point(300, 716)
+        Me.txtWSName_09.Location = New System.Drawing.Point(300, 592)
         Me.txtWSName_09.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_09.MaxLength = 50
         Me.txtWSName_09.Name = "txtWSName_09"
-        Me.txtWSName_09.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_09.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_09.TabIndex = 9
         '
         'lblWSName_10
         '
         Me.lblWSName_10.AutoSize = True
-        Me.lblWSName_10.Location = New System.Drawing.Point(80, 774)
+        Me.lblWSName_10.Location = New System.Drawing.Point(80, 642)
         Me.lblWSName_10.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblWSName_10.Name = "lblWSName_10"
         Me.lblWSName_10.Size = New System.Drawing.Size(130, 24)
@@ -301,20 +301,20 @@ Partial Class WSName
         '
         'txtWSName_10
         '
-        Me.txtWSName_10.Location = New System.Drawing.Point(300, 768)
+        Me.txtWSName_10.Location = New System.Drawing.Point(300, 636)
         Me.txtWSName_10.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.txtWSName_10.MaxLength = 50
         Me.txtWSName_10.Name = "txtWSName_10"
-        Me.txtWSName_10.Size = New System.Drawing.Size(500, 31)
+        Me.txtWSName_10.Size = New System.Drawing.Size(460, 31)
         Me.txtWSName_10.TabIndex = 10
         '
         'btnDataSave
         '
         Me.btnDataSave.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.btnDataSave.Location = New System.Drawing.Point(1012, 582)
+        Me.btnDataSave.Location = New System.Drawing.Point(800, 480)
         Me.btnDataSave.Margin = New System.Windows.Forms.Padding(7, 6, 7, 6)
         Me.btnDataSave.Name = "btnDataSave"
-        Me.btnDataSave.Size = New System.Drawing.Size(390, 70)
+        Me.btnDataSave.Size = New System.Drawing.Size(300, 70)
         Me.btnDataSave.TabIndex = 11
         Me.btnDataSave.Text = "登録"
         Me.btnDataSave.UseVisualStyleBackColor = False
@@ -324,7 +324,7 @@ Partial Class WSName
         Me.lblMessage.AutoSize = True
         Me.lblMessage.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblMessage.ForeColor = System.Drawing.Color.Red
-        Me.lblMessage.Location = New System.Drawing.Point(1012, 690)
+        Me.lblMessage.Location = New System.Drawing.Point(780, 600)
         Me.lblMessage.Margin = New System.Windows.Forms.Padding(7, 0, 7, 0)
         Me.lblMessage.Name = "lblMessage"
         Me.lblMessage.Size = New System.Drawing.Size(0, 24)
