@@ -10,7 +10,7 @@ Public Class MitumoriDataSetTests
     <Fact>
     Public Sub FillThroughOleDbGivesTypedRowsWithTheStoredValues()
         ' As the program's first start does, the database comes from the template beside the program.
-        Dim db As String = Mitumori2.PathMap.WinPath("C:\Mitumori2\DB\Mitumori.accdb")
+        Dim db As String = Ui.WinPath("C:\Mitumori2\DB\Mitumori.accdb")
         If Not IO.File.Exists(db) Then
             IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
             IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), db)

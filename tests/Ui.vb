@@ -67,4 +67,9 @@ Public Module Ui
     Public Sub Click(button As Button)
         button.PerformClick()
     End Sub
+
+    ''' <summary>The program's own WinPath (PathMap.vb is compiled into both programs, so the tests reach Mitumori2's).</summary>
+    Public Function WinPath(path As String) As String
+        Return CStr(GetType(Mitumori2.StartPage).Assembly.GetType("PathMap", True).GetMethod("WinPath").Invoke(Nothing, New Object() {path}))
+    End Function
 End Module

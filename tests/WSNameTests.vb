@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class WSNameTests
 
-    Private ReadOnly Db As String = Mitumori2.WinPath("C:\Mitumori2\DB\Mitumori.accdb")
+    Private ReadOnly Db As String = Ui.WinPath("C:\Mitumori2\DB\Mitumori.accdb")
 
     ''' <summary>Runs SQL on the program's database (SQLite under the stand-in), made from the template as StartPage does.</summary>
     Private Function Sql(text As String) As DataTable
