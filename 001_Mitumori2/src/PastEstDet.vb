@@ -1345,7 +1345,7 @@ Public Class PastEstDet
 
     Private Sub btnHelp_Click(sender As System.Object, e As System.EventArgs) Handles btnHelp.Click
         ' The help file path is relative, so it is resolved against the current working directory.
-        Dim ps As Process = Process.Start(".\Help\H18.pdf")
+        Dim ps As Process = HelpStart(".\Help\H18.pdf")
     End Sub
 
     Private Sub btnHelp_MouseHover(sender As Object, e As System.EventArgs) Handles btnHelp.MouseHover

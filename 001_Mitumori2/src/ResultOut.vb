@@ -27,7 +27,7 @@ Public Class ResultOut
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
 
-        Dim myProcess As Process = Process.Start(".\Help\H07.pdf")
+        Dim myProcess As Process = HelpStart(".\Help\H07.pdf")
 
     End Sub
 

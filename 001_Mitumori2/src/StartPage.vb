@@ -264,7 +264,7 @@ Public Class StartPage
     End Sub
 
     Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelp.Click
-        Dim myProcess As Process = Process.Start(".\Help\H01.pdf")
+        Dim myProcess As Process = HelpStart(".\Help\H01.pdf")
     End Sub
 
     Private Sub btnHelp_MouseHover(sender As Object, e As EventArgs) Handles btnHelp.MouseHover

@@ -56,7 +56,7 @@ Public Class UnitProfit
 
         ' The relative path is resolved against the current directory, and the PDF opens in
         ' whatever program Windows associates with .pdf.
-        Dim p As Process = Process.Start(".\Help\H12.pdf")
+        Dim p As Process = HelpStart(".\Help\H12.pdf")
     End Sub
 
     Private Sub btnHelp_MouseHover(sender As Object, e As System.EventArgs) Handles btnHelp.MouseHover
