@@ -16,7 +16,8 @@ Namespace Global.Microsoft.Reporting.WinForms
 
         Private ReadOnly header As New Label With {.Dock = DockStyle.Top, .Height = 44}
         Private ReadOnly grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True,
-            .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False}
+            .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
+            .AutoGenerateColumns = False, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells}
 
         Public ReadOnly Property LocalReport As New LocalReport
 
@@ -28,6 +29,7 @@ Namespace Global.Microsoft.Reporting.WinForms
         ''' <summary>Loads the report and shows it; a fault is shown in the viewer, as the real one does.</summary>
         Public Sub RefreshReport()
             grid.DataSource = Nothing
+            grid.Columns.Clear()
             Dim definition As String
             Try
                 definition = LocalReport.LoadDefinition()
@@ -48,16 +50,12 @@ Namespace Global.Microsoft.Reporting.WinForms
                 header.Text = "A data source instance has not been supplied for the report's data set."
                 Return
             End If
-            grid.DataSource = source.Value
             ' Only the fields the report's table shows, in its order.
-            Dim shown As New List(Of String)
             For Each m As Match In Regex.Matches(definition, "<Value>=Fields!(\w+)\.Value</Value>")
-                If Not shown.Contains(m.Groups(1).Value) Then shown.Add(m.Groups(1).Value)
+                Dim field As String = m.Groups(1).Value
+                If Not grid.Columns.Contains(field) Then grid.Columns.Add(New DataGridViewTextBoxColumn With {.Name = field, .HeaderText = field, .DataPropertyName = field})
             Next
-            For Each c As DataGridViewColumn In grid.Columns
-                c.Visible = shown.Contains(c.DataPropertyName)
-                If c.Visible Then c.DisplayIndex = shown.IndexOf(c.DataPropertyName)
-            Next
+            grid.DataSource = source.Value
         End Sub
     End Class
 
