@@ -641,7 +641,7 @@ Public Class CollectFiles
         End If
 
         If lblExist_10.Text <> "無" And lblWSName_10.Text <> "" Then
-            ExcelLoad(lblWSName_10.Text, lblWSCode_10.Text, Mid(lblWSName_10.Text, InStr(lblWSName_10.Text, "見積_") + 3, Len(lblWSName_10.Text) - InStr(lblWSName_01.Text, "見積_") - 2 - 5))
+            ExcelLoad(lblWSName_10.Text, lblWSCode_10.Text, Mid(lblWSName_10.Text, InStr(lblWSName_10.Text, "見積_") + 3, Len(lblWSName_10.Text) - InStr(lblWSName_10.Text, "見積_") - 2 - 5))
         End If
 
         ' Byte counts only approximate the file sizes, so the bar is forced to full at the end.

@@ -388,7 +388,7 @@ Public Class CreateFiles
         End If
         If lblWSName_10.Text <> "" Then
             xlsSheet.Unprotect 'シートのロックを解除する
-            xlsSheet.Cells(1, 1) = "卸名 ： " & Mid(lblWSName_10.Text, InStr(lblWSName_02.Text, "見積_") + 3, Len(lblWSName_10.Text) - InStr(lblWSName_10.Text, "見積_") - 2 - 5)
+            xlsSheet.Cells(1, 1) = "卸名 ： " & Mid(lblWSName_10.Text, InStr(lblWSName_10.Text, "見積_") + 3, Len(lblWSName_10.Text) - InStr(lblWSName_10.Text, "見積_") - 2 - 5)
             xlsSheet.Protect() 'シートをロックする
 
             xlsBook.SaveAs(FilePathEXCL & "\" & lblWSName_10.Text, fileNum)
