@@ -201,6 +201,21 @@ Public Class CollectFiles
         cmd.CommandText = "INSERT INTO EstimateCalc ( HOT_Code, JAN_Code, NHI_Code, GEFlag, Sales_Name, Comp_Name, Standard, Package, Pac_TotalNo, Pac_TotalUnit, NHI, TTNHI, Distribution_Company, Manufacture_Company, CalcedDate ) SELECT ProductMaster.HOT_Code, ProductMaster.JAN_Code, ProductMaster.NHI_Code, ProductMaster.GEFlag, ProductMaster.Sales_Name, ProductMaster.Comp_Name, ProductMaster.Standard, ProductMaster.Package, ProductMaster.Pac_TotalNo, ProductMaster.Pac_TotalUnit, ProductMaster.NHI, ProductMaster.TT_NHI, ProductMaster.Distribution_Company, ProductMaster.Manufacture_Company, '" & Mid(StartPage.lblCalcDate.Text, 1, 10) & "' as CalDate FROM EstimatePrice_Remain INNER JOIN ProductMaster ON EstimatePrice_Remain.JAN_Code = ProductMaster.JAN_Code;"
         cmd.ExecuteNonQuery()
 
+        'A-1 
+        '集計データの存在するWSコードをEstimatePrice_Remainから重複なしで取得する。
+        ' Taken before the JAN-matched lines leave Remain, so every wholesaler with a line the
+        ' master does not know by HOT code (a JAN-only line included) gets the JAN-keyed pass.
+        Dim Str As String = ""
+        Strsql = "SELECT EstimatePrice_Remain.WS_Code FROM(EstimatePrice_Remain) GROUP BY EstimatePrice_Remain.WS_Code;"
+        dtaTemp = New OleDbDataAdapter(Strsql, cnt)
+        dtaTemp.Fill(dtsTemp, "NewTBL")
+
+        If dtsTemp.Tables(0).Rows.Count > 0 Then
+            For Each drwTemp In dtsTemp.Tables(0).Rows
+                Str = Str & " " & drwTemp.Item("WS_Code")
+            Next
+        End If
+
         ' Those JAN-matched lines are removed, leaving in Remain only lines found in the master by
         ' neither code. This must run after the insert above and before the placeholder insert
         ' below.
@@ -243,19 +258,6 @@ Public Class CollectFiles
         cmd.CommandText = "UPDATE EstimatePrice INNER JOIN EstimatePrice_Remain ON EstimatePrice.JAN_Code = EstimatePrice_Remain.JAN_Code SET EstimatePrice.Sales_Name = [EstimatePrice_Remain]![Sales_Name], EstimatePrice.Standard = [EstimatePrice_Remain]![Standard], EstimatePrice.Package = [EstimatePrice_Remain]![Package], EstimatePrice.Pac_TotalNo = [EstimatePrice_Remain]![Pac_TotalNo], EstimatePrice.NHI = 0 , EstimatePrice.TT_NHI = 0 , EstimatePrice.Distribution_Company = [EstimatePrice_Remain]![Distribution_Company], EstimatePrice.CalcedDate = '" & Mid(StartPage.lblCalcDate.Text, 1, 10) & "' WHERE (((EstimatePrice_Remain.Rank)=1) AND ((EstimatePrice_Remain.HOT_Code) = '-'));"
         cmd.ExecuteNonQuery()
 
-
-        'A-1 
-        '集計データの存在するWSコードをEstimatePrice_Remainから重複なしで取得する。
-        Dim Str As String = ""
-        Strsql = "SELECT EstimatePrice_Remain.WS_Code FROM(EstimatePrice_Remain) GROUP BY EstimatePrice_Remain.WS_Code;"
-        dtaTemp = New OleDbDataAdapter(Strsql, cnt)
-        dtaTemp.Fill(dtsTemp, "NewTBL")
-
-        If dtsTemp.Tables(0).Rows.Count > 0 Then
-            For Each drwTemp In dtsTemp.Tables(0).Rows
-                Str = Str & " " & drwTemp.Item("WS_Code")
-            Next
-        End If
 
         ' Str is a space-joined list such as " P0001 P0003", searched with InStr. An empty slot
         ' code makes InStr return a nonzero position, but the copy is then empty, so the slot
