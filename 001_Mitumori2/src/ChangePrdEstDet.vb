@@ -1145,7 +1145,7 @@ Public Class ChangePrdEstDet
     End Sub
 
     Private Sub btnBack_Click(sender As System.Object, e As System.EventArgs) Handles btnBack.Click
-        dgvData.DataSource = ""
+        dgvData.DataSource = Nothing
         Me.Close()
     End Sub
 

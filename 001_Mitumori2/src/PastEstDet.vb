@@ -220,12 +220,12 @@ Public Class PastEstDet
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%' And " & _
                             "(SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Sales_Name, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
-            ElseIf rbnDisCom.Checked = True Then
+            ElseIf rbnCompaund.Checked = True Then
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%' And " & _
                             "(SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Comp_Name, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
-            ElseIf rbnCompaund.Checked = True Then
+            ElseIf rbnDisCom.Checked = True Then
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%' And " & _
                             "(SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
@@ -241,11 +241,11 @@ Public Class PastEstDet
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Sales_Name, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
-            ElseIf rbnDisCom.Checked = True Then
+            ElseIf rbnCompaund.Checked = True Then
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Comp_Name, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
-            ElseIf rbnCompaund.Checked = True Then
+            ElseIf rbnDisCom.Checked = True Then
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Distribution_Company, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
@@ -674,12 +674,12 @@ Public Class PastEstDet
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%' And " & _
                             "(SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Sales_Name, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
-            ElseIf rbnDisCom.Checked = True Then
+            ElseIf rbnCompaund.Checked = True Then
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%' And " & _
                             "(SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Comp_Name, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
-            ElseIf rbnCompaund.Checked = True Then
+            ElseIf rbnDisCom.Checked = True Then
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%' And " & _
                             "(SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
@@ -693,11 +693,11 @@ Public Class PastEstDet
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Sales_Name, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
-            ElseIf rbnDisCom.Checked = True Then
+            ElseIf rbnCompaund.Checked = True Then
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Comp_Name, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
-            ElseIf rbnCompaund.Checked = True Then
+            ElseIf rbnDisCom.Checked = True Then
                 sql = sql & "WHERE (((SaveEstimateCalc.SaveCode)=?) AND " & _
                             "((SaveEstimateCalc.CodeBook) Like '%' & ? & '%')) " & _
                             "ORDER BY SaveEstimateCalc.Distribution_Company, SaveEstimateCalc.Standard, SaveEstimateCalc.Pac_TotalNo;"
@@ -1358,7 +1358,7 @@ Public Class PastEstDet
 
     Private Sub btnBack_Click(sender As System.Object, e As System.EventArgs) Handles btnBack.Click
 
-        dgvData.DataSource = ""
+        dgvData.DataSource = Nothing
         Close()
 
     End Sub

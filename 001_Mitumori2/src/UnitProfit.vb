@@ -75,7 +75,7 @@ Public Class UnitProfit
 
         lblCaution.Text = ""
         lblCaution.Visible = False
-        dgvPrdData.DataSource = ""
+        dgvPrdData.DataSource = Nothing
         txtSearchKey.Text = ""
         Me.Close()
     End Sub
@@ -286,8 +286,8 @@ Public Class UnitProfit
         xlsSheet.Cells(i, 3) = "品名"
         xlsSheet.Cells(i, 4) = "一般名"
         xlsSheet.Cells(i, 5) = "規格"
-        xlsSheet.Cells(i, 6) = "薬価"
-        xlsSheet.Cells(i, 7) = "包装"
+        xlsSheet.Cells(i, 6) = "包装"
+        xlsSheet.Cells(i, 7) = "薬価"
         xlsSheet.Cells(i, 8) = "包装数"
         xlsSheet.Cells(i, 9) = "包装薬価"
         xlsSheet.Cells(i, 10) = "見積価"
@@ -415,7 +415,7 @@ Public Class UnitProfit
 
         Dim StkedString As String
         Dim StkedString2 As String
-        dgvPrdData.DataSource = ""
+        dgvPrdData.DataSource = Nothing
         dgvPrdData.DataMember = ""
         cn = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=C:\Mitumori2\DB\Mitumori.accdb")
         cn.Open()

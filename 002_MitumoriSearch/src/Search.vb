@@ -100,7 +100,7 @@ Public Class Search
 
         ' The grid is cleared first, so no old results stay on screen even when the new query
         ' fails.
-        dgvPrdData.DataSource = ""
+        dgvPrdData.DataSource = Nothing
 
         Try
 
