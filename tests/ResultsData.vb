@@ -21,9 +21,8 @@ Friend Module ResultsData
     Public ReadOnly SaveCode As String() = {"S00001", "S00002"}
     Public ReadOnly SaveDate As String() = {"2026/11/10", "2026/12/10"}
 
-    ' Where the program finds a C:\ path here: under HOME, with "/" for "\".
     Public Function Home(path As String) As String
-        Return Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & path.Substring(2).Replace("\"c, "/"c)
+        Return Ui.WinPath(path)
     End Function
 
     ''' <summary>Writes the tally and the two saved tallies into C:\Mitumori2\DB\Mitumori.accdb (emptied first).</summary>
