@@ -9,7 +9,7 @@ Public Class DataUpdateTests
         Dim labels As String = ""
         Dim seen As List(Of String) = Ui.Run(
             Sub()
-                DataLoad.Sql("DELETE FROM MEDIS; DELETE FROM NHI; DELETE FROM ProductMaster; DELETE FROM DataDate;")
+                Sql("DELETE FROM MEDIS; DELETE FROM NHI; DELETE FROM ProductMaster; DELETE FROM DataDate;")
                 DataLoad.StartPageShows(DataLoad.NotLoaded, DataLoad.NotLoaded, DataLoad.NotLoaded)
                 DataLoad.WritePackaging("MEDIS20250401.txt", "ＪＡＮコード",
                     DataLoad.Line("1234567010101", "2171014F1021", "620000001", "ニトロ錠0.3mg「X」", "0.3mg1錠", "100", "錠", "B"),
@@ -24,7 +24,7 @@ Public Class DataUpdateTests
                     New Object() {"2649729S1030", "ケトプロフェン", Nothing, "先発品", Nothing, 17.1})
 
                 Dim f = Mitumori2.My.MyProject.Forms.DataUpdate
-                DataLoad.WhileOpen(f, Sub()
+                WhileOpen(f, Sub()
                                           Ui.Click(f.btnLoadJAN)
                                           Ui.Click(f.btnLoadNHI)
                                           Ui.Click(f.btnLoadJAN)
@@ -36,7 +36,7 @@ Public Class DataUpdateTests
         Assert.Equal({"「包装データ」読込完了", "「薬価基準」読込完了", "「包装データ」読込完了"}, seen.Where(Function(s) s.Contains("完了")).ToArray())
         Assert.Equal("2025/04/01版 読込済,2025/04/01版 読込済,2025/04/01版 読込済,2025/04/01版 読込済", labels)
         Dim rows As New List(Of String)
-        For Each r As DataRow In DataLoad.Sql("SELECT HOT_Code, NHI, TT_NHI, GEFlag, Comp_Name FROM ProductMaster ORDER BY HOT_Code;").Rows
+        For Each r As DataRow In Sql("SELECT HOT_Code, NHI, TT_NHI, GEFlag, Comp_Name FROM ProductMaster ORDER BY HOT_Code;").Rows
             rows.Add(r("HOT_Code") & " " & CDbl(r("NHI")) & " " & CLng(r("TT_NHI")) & " " & r("GEFlag") & " " & r("Comp_Name"))
         Next
         Assert.Equal({"1234567010101 9.6 960 NPC ニトログリセリン",
@@ -51,7 +51,7 @@ Public Class DataUpdateTests
         Dim before As String = "", after As String = ""
         Dim seen As List(Of String) = Ui.Run(
             Sub()
-                DataLoad.Sql("DELETE FROM MEDIS; DELETE FROM ProductMaster; DELETE FROM DataDate;" &
+                Sql("DELETE FROM MEDIS; DELETE FROM ProductMaster; DELETE FROM DataDate;" &
                              "INSERT INTO MEDIS (HOT_Code, NHI_Code) VALUES ('1234567010101', '2171014F1021');" &
                              "INSERT INTO ProductMaster (HOT_Code, NHI_Code) VALUES ('1234567010101', '2171014F1021');" &
                              "INSERT INTO DataDate (DataDate, Class) VALUES ('2025/04/01', 'JAN');")
@@ -61,7 +61,7 @@ Public Class DataUpdateTests
                     DataLoad.Line("2345678010101", "1149019F1030", "620000002", "ロキソプロフェン錠60mg「Z」", "60mg1錠", "100", "錠", "D"))
 
                 Dim f = Mitumori2.My.MyProject.Forms.DataUpdate
-                DataLoad.WhileOpen(f, Sub()
+                WhileOpen(f, Sub()
                                           before = f.lblJanDataDate.Text & "," & Mitumori2.My.MyProject.Forms.StartPage.lblJanDataDate.Text
                                           Ui.Click(f.btnLoadJAN)
                                           after = f.lblJanDataDate.Text & "," & Mitumori2.My.MyProject.Forms.StartPage.lblJanDataDate.Text
@@ -71,23 +71,23 @@ Public Class DataUpdateTests
         Assert.Equal({"「包装データ」を読込みます。よろしいですか？", "「MEDIS20250501.txt」は「包装データ」のファイルではありません。読込を中止しました。"}, seen.ToArray())
         Assert.Equal("2025/04/01版 読込済,2025/04/01版 読込済", before)
         Assert.Equal(before, after)
-        Assert.Equal("1234567010101", DataLoad.Sql("SELECT group_concat(HOT_Code) FROM MEDIS;").Rows(0)(0))
-        Assert.Equal("1234567010101", DataLoad.Sql("SELECT group_concat(HOT_Code) FROM ProductMaster;").Rows(0)(0))
-        Assert.Equal("2025/04/01 JAN", DataLoad.Sql("SELECT group_concat(DataDate || ' ' || Class) FROM DataDate;").Rows(0)(0))
+        Assert.Equal("1234567010101", Sql("SELECT group_concat(HOT_Code) FROM MEDIS;").Rows(0)(0))
+        Assert.Equal("1234567010101", Sql("SELECT group_concat(HOT_Code) FROM ProductMaster;").Rows(0)(0))
+        Assert.Equal("2025/04/01 JAN", Sql("SELECT group_concat(DataDate || ' ' || Class) FROM DataDate;").Rows(0)(0))
     End Sub
 
     <Fact>
     Public Sub TheTabletSumCountsTheNumberThatStartsTheStandard()
         Ui.Run(Sub()
-                   DataLoad.Sql("DELETE FROM MEDIS; DELETE FROM DataDate;")
+                   Sql("DELETE FROM MEDIS; DELETE FROM DataDate;")
                    DataLoad.StartPageShows(DataLoad.NotLoaded, DataLoad.NotLoaded, DataLoad.NotLoaded)
                    DataLoad.WritePackaging("MEDIS20250401.txt", "ＪＡＮコード",
                        DataLoad.Line("2345678010101", "1149019F1030", "620000002", "ロキソプロフェン錠60mg「Z」", "10錠/20錠", "10", "錠", "D"))
                    Dim f = Mitumori2.My.MyProject.Forms.DataUpdate
-                   DataLoad.WhileOpen(f, Sub() Ui.Click(f.btnLoadJAN))
+                   WhileOpen(f, Sub() Ui.Click(f.btnLoadJAN))
                End Sub, "Yes", "OK")
 
-        Assert.Equal(30.0, CDbl(DataLoad.Sql("SELECT UnitNo FROM MEDIS;").Rows(0)(0)))
+        Assert.Equal(30.0, CDbl(Sql("SELECT UnitNo FROM MEDIS;").Rows(0)(0)))
     End Sub
 End Class
 
@@ -100,21 +100,6 @@ Friend Module DataLoad
         Dim d As String = Ui.WinPath("C:\Mitumori2\" & name)
         IO.Directory.CreateDirectory(d)
         Return d
-    End Function
-
-    ''' <summary>Runs SQL on the program's database (SQLite under the stand-in), made from the template as StartPage does.</summary>
-    Public Function Sql(text As String) As DataTable
-        Dim db As String = Ui.WinPath("C:\Mitumori2\DB\Mitumori.accdb")
-        If Not IO.File.Exists(db) Then
-            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), db)
-        End If
-        Dim t As New DataTable()
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
-            c.Open()
-            t.Load(New Mono.Data.Sqlite.SqliteCommand(text, c).ExecuteReader())
-        End Using
-        Return t
     End Function
 
     ''' <summary>The load states StartPage shows (as its DispDataDate writes them), which the forms read.</summary>
@@ -161,23 +146,4 @@ Friend Module DataLoad
         End Using
     End Sub
 
-    ''' <summary>Opens the form as its caller does (ShowDialog) and runs act once it is up; the form is closed after.</summary>
-    Public Sub WhileOpen(f As Form, act As Action)
-        Dim err As Exception = Nothing
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               Try
-                                   act()
-                               Catch ex As Exception
-                                   err = ex
-                               Finally
-                                   If f.Visible Then f.Close()
-                               End Try
-                           End Sub
-        t.Start()
-        f.ShowDialog()
-        t.Dispose()
-        If err IsNot Nothing Then Throw err
-    End Sub
 End Module

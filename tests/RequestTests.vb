@@ -12,21 +12,6 @@ Public Class RequestTests
     Private Shared ReadOnly RequestDir As String = Root & "/見積依頼"
     Private Shared ReadOnly AnswerDir As String = Root & "/回収読込"
 
-    ''' <summary>Runs SQL on the program's database (SQLite under the stand-in), made from the template as StartPage does.</summary>
-    Private Shared Function Sql(text As String) As DataTable
-        Dim db As String = Root & "/DB/Mitumori.accdb"
-        If Not IO.File.Exists(db) Then
-            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), db)
-        End If
-        Dim t As New DataTable()
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
-            c.Open()
-            t.Load(New Mono.Data.Sqlite.SqliteCommand(text, c).ExecuteReader())
-        End Using
-        Return t
-    End Function
-
     ''' <summary>Rows of a query as "a|b|c" lines, Null as empty.</summary>
     Private Shared Function Lines(text As String) As String
         Dim out As New List(Of String)
@@ -62,26 +47,6 @@ Public Class RequestTests
         sp.lblNhiDataDate.Text = "2025/01/10版 読込済"
         sp.lblSelectPrd.Text = "2025/01/11 読込済"
         sp.lblUsingPeriod.Text = "試用期限：2099/01/01"
-    End Sub
-
-    ''' <summary>Opens a form as its caller does (modal) and runs act once it is up; the form is closed after.</summary>
-    Private Shared Sub WhileOpen(f As Form, act As Action)
-        Dim err As Exception = Nothing
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               Try
-                                   act()
-                               Catch ex As Exception
-                                   err = ex
-                               Finally
-                                   If f.Visible Then f.Close()
-                               End Try
-                           End Sub
-        t.Start()
-        f.ShowDialog()
-        t.Dispose()
-        If err IsNot Nothing Then Throw err
     End Sub
 
     Private Shared Function OpenSheet(path As String) As ISheet

@@ -4,42 +4,6 @@
 ''' </summary>
 Public Class ResultListTests
 
-    Private ReadOnly Db As String = Ui.WinPath("C:\Mitumori2\DB\Mitumori.accdb")
-
-    ''' <summary>Runs SQL on the program's database (SQLite under the stand-in), made from the template as StartPage does.</summary>
-    Private Sub Sql(text As String)
-        If Not IO.File.Exists(Db) Then
-            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Db))
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), Db)
-        End If
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Db)
-            c.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(text, c)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    ''' <summary>Runs open, then act once the form f is up; the form is closed after.</summary>
-    Private Sub WhenShown(f As Form, open As Action, act As Action)
-        Dim err As Exception = Nothing
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               If Not f.Visible Then Return
-                               t.Stop()
-                               Try
-                                   act()
-                               Catch ex As Exception
-                                   err = ex
-                               Finally
-                                   If f.Visible Then f.Close()
-                               End Try
-                           End Sub
-        t.Start()
-        open()
-        t.Dispose()
-        If err IsNot Nothing Then Throw err
-    End Sub
 
     <Fact>
     Public Sub TwoWholesalersGetTheirReportWithEachProductsPriceRatioAndRank()

@@ -97,7 +97,7 @@ Friend Module ResultsData
 
     ''' <summary>Runs act once the form is up (inside the ShowDialog the program calls); on a failure it
     ''' closes the form and keeps the error, which Check then throws.</summary>
-    Public Sub WhenShown(form As Form, act As Action)
+    Public Sub OnceShown(form As Form, act As Action)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                If Not form.Visible Then Return

@@ -16,7 +16,7 @@ Public Class ResultsTests
                           ResultsData.Fill()
                           F.StartPage.Show()
                           Application.DoEvents()
-                          WhenShown(F.SearchResult, Sub()
+                          OnceShown(F.SearchResult, Sub()
                                                         Try
                                                             act()
                                                         Finally
@@ -48,7 +48,7 @@ Public Class ResultsTests
     Public Sub UnitProfit_SearchesWinnersInEachOrder()
         InHub(Sub()
                   Assert.Equal("2026/12/10 集計", F.SearchResult.lblCalcDate.Text)
-                  WhenShown(F.UnitProfit, Sub()
+                  OnceShown(F.UnitProfit, Sub()
                                               Dim u = F.UnitProfit
                                               u.txtSearchKey.Text = Amlo
                                               u.rbnUnitProfit.Checked = True
@@ -78,7 +78,7 @@ Public Class ResultsTests
     <Fact>
     Public Sub UnitProfit_FileDHeadersNameTheirData()
         Dim seen = InHub(Sub()
-                             WhenShown(F.UnitProfit, Sub()
+                             OnceShown(F.UnitProfit, Sub()
                                                          F.UnitProfit.txtSearchKey.Text = "ロキソニン"
                                                          F.UnitProfit.rbnUnitProfit.Checked = True
                                                          F.UnitProfit.btnExcelOut.PerformClick()
@@ -94,7 +94,7 @@ Public Class ResultsTests
     <Fact>
     Public Sub ResultFileOut_WritesFilesAbc()
         Dim seen = InHub(Sub()
-                             WhenShown(F.ResultFileOut, Sub()
+                             OnceShown(F.ResultFileOut, Sub()
                                                             Dim r = F.ResultFileOut
                                                             Assert.Equal("落札品目_ベータ商事_20261210.xlsx", r.lblWSName_02.Text)
                                                             r.btnCreateFile1.PerformClick()
@@ -116,7 +116,7 @@ Public Class ResultsTests
     <Fact>
     Public Sub ChangePrdEst_ShowsPricesAcrossTallies()
         InHub(Sub()
-                  WhenShown(F.ChangePrdEst, Sub()
+                  OnceShown(F.ChangePrdEst, Sub()
                                                 Dim c = F.ChangePrdEst
                                                 c.chbData_01.Checked = True
                                                 c.chbData_02.Checked = True
@@ -147,8 +147,8 @@ Public Class ResultsTests
     <Fact>
     Public Sub PastEst_SearchesSavedTally()
         InHub(Sub()
-                  WhenShown(F.PastEst, Sub()
-                                           WhenShown(F.PastEstDet, Sub()
+                  OnceShown(F.PastEst, Sub()
+                                           OnceShown(F.PastEstDet, Sub()
                                                                        Dim d = F.PastEstDet
                                                                        d.txtProduct.Text = Amlo
                                                                        d.rbnName.Checked = True
@@ -173,8 +173,8 @@ Public Class ResultsTests
     <Fact>
     Public Sub PastEstDet_EachSortRadioOrdersByItsOwnColumn()
         Dim seen = InHub(Sub()
-                             WhenShown(F.PastEst, Sub()
-                                                      WhenShown(F.PastEstDet, Sub()
+                             OnceShown(F.PastEst, Sub()
+                                                      OnceShown(F.PastEstDet, Sub()
                                                                                   Dim d = F.PastEstDet
                                                                                   d.txtProduct.Text = ""
                                                                                   d.rbnDisCom.Checked = True

@@ -6,7 +6,7 @@ Public Class SelectProductTests
 
     ''' <summary>Loaded packaging and price data: HOT, JAN, price code, receipt code, name, ingredient, standard, seller; packs of 100 or 200.</summary>
     Private Shared Sub LoadedProducts()
-        DataLoad.Sql("DELETE FROM ProductMaster; DELETE FROM InputedCode; DELETE FROM InputedCode_TEMP; DELETE FROM DataDate WHERE Class = 'PRD';")
+        Sql("DELETE FROM ProductMaster; DELETE FROM InputedCode; DELETE FROM InputedCode_TEMP; DELETE FROM DataDate WHERE Class = 'PRD';")
         For Each p As String() In {
             New String() {"1234567010101", "4987123456789", "2171014F1021", "620000001", "ニトロ錠0.3mg「X」", "ニトログリセリン", "0.3mg1錠", "販売B"},
             New String() {"1234567010102", "4987123456796", "2171014F1021", "620000001", "ニトロ錠0.3mg「X」", "ニトログリセリン", "0.3mg1錠", "販売B"},
@@ -15,7 +15,7 @@ Public Class SelectProductTests
             New String() {"3456789010101", "4987345678901", "2649729S1030", "620000003", "ケトプロフェンテープ20mg「V」", "ケトプロフェン", "7cm×10cm1枚", "販売F"},
             New String() {"4567890010101", "4987456789012", "1124009F1020", "620000004", "ブロチゾラム錠0.25mg「U」", "ブロチゾラム", "0.25mg1錠", "販売H"},
             New String() {"5678901010101", "4987567890123", "1129009F1025", "620000005", "ゾルピデム錠5mg「T」", "ゾルピデム", "5mg1錠", "販売J"}}
-            DataLoad.Sql(String.Format("INSERT INTO ProductMaster (HOT_Code, JAN_Code, NHI_Code, Recepto_Code1, Sales_Name, Comp_Name, Standard, Distribution_Company, " &
+            Sql(String.Format("INSERT INTO ProductMaster (HOT_Code, JAN_Code, NHI_Code, Recepto_Code1, Sales_Name, Comp_Name, Standard, Distribution_Company, " &
                 "Manufacture_Company, Package, Pac_TotalNo, NHI, TT_NHI, Code_Book) VALUES ('{0}', '{1}', '{2}', '{3}', '{4}', '{5}', '{6}', '{7}', '製造', 'PTP', {8}, 10, {8} * 10, '{4} {5} {7} 製造');",
                 p(0), p(1), p(2), p(3), p(4), p(5), p(6), p(7), CInt(p(0).Substring(12)) * 100))
         Next
@@ -23,7 +23,7 @@ Public Class SelectProductTests
     End Sub
 
     Private Shared Function Flags(column As String) As String
-        Return CStr(DataLoad.Sql("SELECT group_concat(HOT_Code) FROM (SELECT HOT_Code FROM ProductMaster WHERE " & column & " = -1 ORDER BY HOT_Code);").Rows(0)(0))
+        Return CStr(Sql("SELECT group_concat(HOT_Code) FROM (SELECT HOT_Code FROM ProductMaster WHERE " & column & " = -1 ORDER BY HOT_Code);").Rows(0)(0))
     End Function
 
     <Fact>
@@ -46,7 +46,7 @@ Public Class SelectProductTests
                 End Using
 
                 Dim f = Mitumori2.My.MyProject.Forms.SelectProduct
-                DataLoad.WhileOpen(f, Sub()
+                WhileOpen(f, Sub()
                                           shown = f.lblFilename_01.Text & "," & f.lblFilename_02.Text
                                           Ui.Click(f.btnDataLoad)
                                           shown &= "," & f.lblSelectPrd.Text
@@ -58,8 +58,8 @@ Public Class SelectProductTests
         Dim today As String = Date.Today.ToString("yyyy\/MM\/dd")
         Assert.Equal({"見積品目特定データを読込んでよろしいですか？", "読込終了しました。"}, seen.ToArray())
         Assert.Equal("list2.xls,list1.csv," & today & " 読込済," & today & " 読込済", shown)
-        Assert.Equal(today, DataLoad.Sql("SELECT DataDate FROM DataDate WHERE Class = 'PRD';").Rows(0)(0))
-        Assert.Equal(4L, DataLoad.Sql("SELECT count(*) FROM InputedCode_TEMP;").Rows(0)(0))
+        Assert.Equal(today, Sql("SELECT DataDate FROM DataDate WHERE Class = 'PRD';").Rows(0)(0))
+        Assert.Equal(4L, Sql("SELECT count(*) FROM InputedCode_TEMP;").Rows(0)(0))
         Assert.Equal("1234567010101,1234567010102,2345678010101,3456789010101,4567890010101", Flags("Mit_Flag"))
         Assert.Equal("1234567010101,1234567010102,2345678010101,2345678020101,3456789010101,4567890010101", Flags("Mit_Flag_2"))
     End Sub
@@ -74,8 +74,8 @@ Public Class SelectProductTests
                 LoadedProducts()
                 f = Mitumori2.My.MyProject.Forms.ProductMaintenance
                 ' The list read before chose the ニトロ packs (by their price code).
-                DataLoad.Sql("INSERT INTO InputedCode (CodeNo, Check_Flag, Code_Flag) VALUES ('2171014F1021', -1, 'F');")
-                DataLoad.WhileOpen(f, Sub()
+                Sql("INSERT INTO InputedCode (CodeNo, Check_Flag, Code_Flag) VALUES ('2171014F1021', -1, 'F');")
+                WhileOpen(f, Sub()
                                           f.txtProduct.Text = "ロキソ 販売K"
                                           Ui.Click(f.btnSearch)
                                           found = ticks()
@@ -86,7 +86,7 @@ Public Class SelectProductTests
                                           f.dgvData.Rows(1).Cells(1).Value = False
                                           Ui.Click(f.btnBack)
                                       End Sub)
-                DataLoad.WhileOpen(f, Sub()
+                WhileOpen(f, Sub()
                                           Ui.Click(f.btnSearch)
                                           reopened = ticks()
                                           Ui.Click(f.btnMaintenanceDel)
@@ -98,6 +98,6 @@ Public Class SelectProductTests
         Assert.Equal("ケトプロフェンテープ20mg「V」-100,ゾルピデム錠5mg「T」-100,ニトロ錠0.3mg「X」+100,ニトロ錠0.3mg「X」-200,ブロチゾラム錠0.25mg「U」-100,ロキソプロフェン錠60mg「K」+100,ロキソプロフェン錠60mg「Z」-100", reopened)
         Assert.Equal(reopened.Replace("「X」-", "「X」+").Replace("「K」+", "「K」-"), cleared)
         Assert.Equal({"個別設定の見積品情報をクリアしてよろしいですか？", "個別設定の見積品情報をクリアしました。"}, seen.ToArray())
-        Assert.Equal(0L, DataLoad.Sql("SELECT count(*) FROM InputedCode WHERE Code_Flag = 'U';").Rows(0)(0))
+        Assert.Equal(0L, Sql("SELECT count(*) FROM InputedCode WHERE Code_Flag = 'U';").Rows(0)(0))
     End Sub
 End Class

@@ -72,4 +72,44 @@ Public Module Ui
     Public Function WinPath(path As String) As String
         Return CStr(GetType(Mitumori2.StartPage).Assembly.GetType("PathMap", True).GetMethod("WinPath").Invoke(Nothing, New Object() {path}))
     End Function
+    ''' <summary>Runs SQL on the program's database (SQLite under the stand-in), made from the template as StartPage does.</summary>
+    Public Function Sql(text As String) As DataTable
+        Dim db As String = WinPath("C:\Mitumori2\DB\Mitumori.accdb")
+        If Not IO.File.Exists(db) Then
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), db)
+        End If
+        Dim t As New DataTable()
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
+            c.Open()
+            t.Load(New Mono.Data.Sqlite.SqliteCommand(text, c).ExecuteReader())
+        End Using
+        Return t
+    End Function
+
+    ''' <summary>Opens the form as its caller does (ShowDialog) and runs act once it is up; the form is closed after.</summary>
+    Public Sub WhileOpen(f As Form, act As Action)
+        WhenShown(f, Sub() f.ShowDialog(), act)
+    End Sub
+
+    ''' <summary>Runs open, then act once the form f is up; the form is closed after.</summary>
+    Public Sub WhenShown(f As Form, open As Action, act As Action)
+        Dim err As Exception = Nothing
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If Not f.Visible Then Return
+                               t.Stop()
+                               Try
+                                   act()
+                               Catch ex As Exception
+                                   err = ex
+                               Finally
+                                   If f.Visible Then f.Close()
+                               End Try
+                           End Sub
+        t.Start()
+        open()
+        t.Dispose()
+        If err IsNot Nothing Then Throw err
+    End Sub
 End Module

@@ -4,21 +4,6 @@
 ''' </summary>
 Public Class WSNameTests
 
-    Private ReadOnly Db As String = Ui.WinPath("C:\Mitumori2\DB\Mitumori.accdb")
-
-    ''' <summary>Runs SQL on the program's database (SQLite under the stand-in), made from the template as StartPage does.</summary>
-    Private Function Sql(text As String) As DataTable
-        If Not IO.File.Exists(Db) Then
-            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Db))
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), Db)
-        End If
-        Dim t As New DataTable()
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Db)
-            c.Open()
-            t.Load(New Mono.Data.Sqlite.SqliteCommand(text, c).ExecuteReader())
-        End Using
-        Return t
-    End Function
 
     Private Function OnStage() As String
         Dim names As New List(Of String)
@@ -27,26 +12,6 @@ Public Class WSNameTests
         Next
         Return String.Join(",", names)
     End Function
-
-    ''' <summary>Opens the form as DataUpdate does and runs act once it is up; the form is closed after.</summary>
-    Private Sub WhileOpen(f As Form, act As Action)
-        Dim err As Exception = Nothing
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               Try
-                                   act()
-                               Catch ex As Exception
-                                   err = ex
-                               Finally
-                                   If f.Visible Then f.Close()
-                               End Try
-                           End Sub
-        t.Start()
-        f.ShowDialog()
-        t.Dispose()
-        If err IsNot Nothing Then Throw err
-    End Sub
 
     <Fact>
     Public Sub SavedNamesComeBackAndABlankBoxGoesOffStage()
