@@ -1,20 +1,9 @@
 ''' <summary>The program's typed DataSet MitumoriDataSet over its database (issue 6).</summary>
 Public Class MitumoriDataSetTests
 
-    ' The OleDb classes the program is built with (off Windows the stand-in compiled into it); the test
-    ' names them through the program's assembly, as System.Data holds classes of the same names.
-    Private Shared Function ProgramOleDb(name As String, ParamArray args As Object()) As Object
-        Return Activator.CreateInstance(GetType(Mitumori2.MitumoriDataSet).Assembly.GetType("System.Data.OleDb." & name, True), args)
-    End Function
-
     <Fact>
     Public Sub FillThroughOleDbGivesTypedRowsWithTheStoredValues()
-        ' As the program's first start does, the database comes from the template beside the program.
-        Dim db As String = Ui.WinPath("C:\Mitumori2\DB\Mitumori.accdb")
-        If Not IO.File.Exists(db) Then
-            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), db)
-        End If
+        ProgramDb()
         Dim ds As New Mitumori2.MitumoriDataSet()
         Dim cnt As Object = ProgramOleDb("OleDbConnection", "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=C:\Mitumori2\DB\Mitumori.accdb")
         cnt.Open()

@@ -3,12 +3,6 @@ Public Class OleDbTests
 
     Private Const ViewDb As String = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=C:\Mitumori2\DB\Mitumori_View.accdb"
 
-    ' The OleDb classes the programs are built with (off Windows the stand-in compiled into them); they
-    ' are named through a program's assembly, as System.Data holds classes of the same names.
-    Private Shared Function ProgramOleDb(name As String, ParamArray args As Object()) As Object
-        Return Activator.CreateInstance(GetType(MitumoriSearch.Search).Assembly.GetType("System.Data.OleDb." & name, True), args)
-    End Function
-
     ''' <summary>A fresh copy of the template beside the tests as the search program's database; runs the statements.</summary>
     Private Shared Function FreshViewDb(ParamArray sql As String()) As Object
         Dim db As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Mitumori2", "DB", "Mitumori_View.accdb")

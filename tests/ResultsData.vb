@@ -27,10 +27,7 @@ Friend Module ResultsData
 
     ''' <summary>Writes the tally and the two saved tallies into C:\Mitumori2\DB\Mitumori.accdb (emptied first).</summary>
     Public Sub Fill()
-        Dim db As String = Home("C:\Mitumori2\DB\Mitumori.accdb")
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
-        ' As the program's first start does, the database comes from the template beside the program.
-        If Not IO.File.Exists(db) Then IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), db)
+        Dim db As String = ProgramDb()
         IO.Directory.CreateDirectory(Home("C:\Mitumori2\集計結果"))
         Using cn As New SqliteConnection("Data Source=" & db)
             cn.Open()

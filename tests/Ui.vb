@@ -72,15 +72,28 @@ Public Module Ui
     Public Function WinPath(path As String) As String
         Return CStr(GetType(Mitumori2.StartPage).Assembly.GetType("PathMap", True).GetMethod("WinPath").Invoke(Nothing, New Object() {path}))
     End Function
-    ''' <summary>Runs SQL on the program's database (SQLite under the stand-in), made from the template as StartPage does.</summary>
-    Public Function Sql(text As String) As DataTable
+    ''' <summary>The program's database file, made from the template beside the program as StartPage's first start does.</summary>
+    Public Function ProgramDb() As String
         Dim db As String = WinPath("C:\Mitumori2\DB\Mitumori.accdb")
         If Not IO.File.Exists(db) Then
             IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(db))
             IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mitumori.accdb"), db)
         End If
+        Return db
+    End Function
+
+    ''' <summary>
+    ''' The OleDb classes the program is built with (off Windows the stand-in compiled into it), named
+    ''' through the program's assembly, as System.Data holds classes of the same names.
+    ''' </summary>
+    Public Function ProgramOleDb(name As String, ParamArray args As Object()) As Object
+        Return Activator.CreateInstance(GetType(Mitumori2.StartPage).Assembly.GetType("System.Data.OleDb." & name, True), args)
+    End Function
+
+    ''' <summary>Runs SQL on the program's database (SQLite under the stand-in), made from the template as StartPage does.</summary>
+    Public Function Sql(text As String) As DataTable
         Dim t As New DataTable()
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & ProgramDb())
             c.Open()
             t.Load(New Mono.Data.Sqlite.SqliteCommand(text, c).ExecuteReader())
         End Using
