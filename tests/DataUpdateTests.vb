@@ -7,6 +7,7 @@ Public Class DataUpdateTests
     <Fact>
     Public Sub PackagingThenPricesThenPackagingAgainGivesEachPackItsPrice()
         Dim labels As String = ""
+        Dim codeBook As String = ""
         Dim seen As List(Of String) = Ui.Run(
             Sub()
                 Sql("DELETE FROM MEDIS; DELETE FROM NHI; DELETE FROM ProductMaster; DELETE FROM DataDate;")
@@ -27,6 +28,7 @@ Public Class DataUpdateTests
                 WhileOpen(f, Sub()
                                           Ui.Click(f.btnLoadJAN)
                                           Ui.Click(f.btnLoadNHI)
+                                          codeBook = CStr(Sql("SELECT Code_Book FROM ProductMaster WHERE HOT_Code = '2345678010101';").Rows(0)(0))
                                           Ui.Click(f.btnLoadJAN)
                                           labels = f.lblJanDataDate.Text & "," & f.lblNhiDataDate.Text
                                       End Sub)
@@ -35,6 +37,8 @@ Public Class DataUpdateTests
 
         Assert.Equal({"「包装データ」読込完了", "「薬価基準」読込完了", "「包装データ」読込完了"}, seen.Where(Function(s) s.Contains("完了")).ToArray())
         Assert.Equal("2025/04/01版 読込済,2025/04/01版 読込済,2025/04/01版 読込済,2025/04/01版 読込済", labels)
+        ' one packaging and one price load: the generic name can be searched (issue 18)
+        Assert.Contains("ロキソプロフェンナトリウム水和物", codeBook)
         Dim rows As New List(Of String)
         For Each r As DataRow In Sql("SELECT HOT_Code, NHI, TT_NHI, GEFlag, Comp_Name FROM ProductMaster ORDER BY HOT_Code;").Rows
             rows.Add(r("HOT_Code") & " " & CDbl(r("NHI")) & " " & CLng(r("TT_NHI")) & " " & r("GEFlag") & " " & r("Comp_Name"))

@@ -70,6 +70,9 @@ Public Class OleDbTests
         ' & takes Null as "" (DataUpdate's Code_Book)
         Run(cn, "UPDATE ProductMaster SET ProductMaster.Code_Book = [ProductMaster]![Sales_Name] & ' ' & [ProductMaster]![Comp_Name] & ' ' & [ProductMaster]![Distribution_Company];")
         Assert.Equal("A  D", CStr(Rows(cn, "SELECT Code_Book FROM ProductMaster")(0)(0)))
+        ' SET items take effect in order: Code_Book reads the Comp_Name set before it (DataUpdate's AddNHI)
+        Run(cn, "UPDATE ProductMaster SET ProductMaster.Comp_Name = 'G', ProductMaster.Code_Book = [ProductMaster]![Sales_Name] & ' ' & [ProductMaster]![Comp_Name];")
+        Assert.Equal("A G", CStr(Rows(cn, "SELECT Code_Book FROM ProductMaster")(0)(0)))
         ' / divides as Double; the join matches 'h1  ' with 'H1'; the updated table may be the right-hand one
         Run(cn, "UPDATE ProductMaster INNER JOIN EstimatePrice ON ProductMaster.HOT_Code = EstimatePrice.HOT_Code SET EstimatePrice.ProfitRatio = 1-[EstimatePrice]![EstimatePrice]/[EstimatePrice]![TT_NHI], EstimatePrice.UnitProfit = [ProductMaster]![Pac_TotalNo]/[ProductMaster]![UnitNo];")
         Dim r As DataRow = Rows(cn, "SELECT ProfitRatio, UnitProfit FROM EstimatePrice")(0)

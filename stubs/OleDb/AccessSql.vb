@@ -3,8 +3,8 @@ Option Strict On
 ' Part of the OleDb stand-in (stubs/OleDb/OleDb.vb): translates the Access (Jet / ACE) SQL the programs
 ' send into SQLite SQL with Jet's results: [T]![C] and bracketed names, True/False as -1/0, "&" joining
 ' text with Null as "", "/" dividing as Double, constants in GROUP BY, DELETE T.col FROM(T), qualified
-' SET targets, UPDATE A INNER JOIN B ON ... SET ... (either table updated), and values stored into
-' Long/Integer/Yes-No columns converted as Access does (JetFunctions); text is stored without trailing
+' SET targets applied in order, UPDATE A INNER JOIN B ON ... SET ... (either table updated), and values
+' stored into Long/Integer/Yes-No columns converted as Access does (JetFunctions); text is stored without trailing
 ' spaces, which Access's comparisons ignore.
 
 Imports System.Text
@@ -422,6 +422,8 @@ Namespace Global.System.Data.OleDb
             End If
             Dim types As List(Of String()) = conn.ColumnsOf(target)
             Dim result As New List(Of Tok) From {toks(0), New Tok(K.Name, target), toks(setAt)}
+            ' Access applies the SET items in order: an item reads the value an earlier one set.
+            Dim setValues As New Dictionary(Of String, List(Of Tok))(StringComparer.OrdinalIgnoreCase)
             For a As Integer = 0 To assigns.Count - 1
                 Dim asg As List(Of Tok) = assigns(a)
                 Dim eq As Integer = asg.FindIndex(Function(t) t.IsOp("="))
@@ -432,7 +434,9 @@ Namespace Global.System.Data.OleDb
                 If a > 0 Then result.Add(New Tok(K.Op, ","))
                 result.Add(New Tok(K.Name, column.Text))
                 result.Add(asg(eq))
-                result.AddRange(Stored(asg.GetRange(eq + 1, asg.Count - eq - 1), TypeOf1(types, column.Text)))
+                Dim value As List(Of Tok) = Stored(WithSetValues(asg.GetRange(eq + 1, asg.Count - eq - 1), target, setValues), TypeOf1(types, column.Text))
+                setValues(column.Text) = value
+                result.AddRange(value)
             Next
             If lone IsNot Nothing Then
                 If where >= 0 Then result.AddRange(toks.GetRange(where, toks.Count - where))
@@ -482,6 +486,28 @@ Namespace Global.System.Data.OleDb
                 result.AddRange(toks.GetRange(where + 1, toks.Count - where - 1))
                 result.Add(New Tok(K.Op, ")"))
             End If
+            Return result
+        End Function
+
+        ''' <summary>expr with each reference to a column of target that an earlier SET item set replaced by that item's value.</summary>
+        Private Function WithSetValues(expr As List(Of Tok), target As String, setValues As Dictionary(Of String, List(Of Tok))) As List(Of Tok)
+            Dim result As New List(Of Tok)
+            Dim i As Integer = 0
+            While i < expr.Count
+                Dim t As Tok = expr(i)
+                Dim qualified As Boolean = t.IsIdent AndAlso i + 2 < expr.Count AndAlso expr(i + 1).IsOp(".") AndAlso String.Equals(t.Text, target, StringComparison.OrdinalIgnoreCase)
+                Dim column As Tok = If(qualified, expr(i + 2), t)
+                Dim bare As Boolean = Not qualified AndAlso t.IsIdent AndAlso Not (i > 0 AndAlso expr(i - 1).IsOp(".")) AndAlso Not NextIsDot(expr, i) AndAlso Not (i + 1 < expr.Count AndAlso expr(i + 1).IsOp("("))
+                If (qualified OrElse bare) AndAlso column.IsIdent AndAlso setValues.ContainsKey(column.Text) Then
+                    result.Add(New Tok(K.Op, "("))
+                    result.AddRange(setValues(column.Text))
+                    result.Add(New Tok(K.Op, ")"))
+                    i += If(qualified, 3, 1)
+                Else
+                    result.Add(t)
+                    i += 1
+                End If
+            End While
             Return result
         End Function
 
