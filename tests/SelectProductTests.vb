@@ -66,7 +66,7 @@ Public Class SelectProductTests
 
     <Fact>
     Public Sub SingleProductsAreTickedAndUntickedAndTheChoicesCanBeCleared()
-        Dim found As String = "", reopened As String = "", cleared As String = ""
+        Dim found As String = "", reopened As String = "", cleared As String = "", stored As String = ""
         Dim f As Mitumori2.ProductMaintenance = Nothing
         Dim ticks = Function() String.Join(",", f.dgvData.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).Value & If(CBool(r.Cells(1).Value), "+", "-") & r.Cells(6).Value))
         Dim seen As List(Of String) = Ui.Run(
@@ -84,6 +84,7 @@ Public Class SelectProductTests
                                           Ui.Click(f.btnSearch)
                                           found &= "|" & ticks()
                                           f.dgvData.Rows(1).Cells(1).Value = False
+                                          stored = Flags("Mit_Flag")
                                           Ui.Click(f.btnBack)
                                       End Sub)
                 WhileOpen(f, Sub()
@@ -95,6 +96,8 @@ Public Class SelectProductTests
             End Sub, "Yes", "OK")
 
         Assert.Equal("ロキソプロフェン錠60mg「K」-100|ニトロ錠0.3mg「X」+100,ニトロ錠0.3mg「X」+200", found)
+        ' both choices reach Mit_Flag, which CreateFiles counts, without reopening the form (issue 19)
+        Assert.Equal("1234567010101,2345678020101", stored)
         Assert.Equal("ケトプロフェンテープ20mg「V」-100,ゾルピデム錠5mg「T」-100,ニトロ錠0.3mg「X」+100,ニトロ錠0.3mg「X」-200,ブロチゾラム錠0.25mg「U」-100,ロキソプロフェン錠60mg「K」+100,ロキソプロフェン錠60mg「Z」-100", reopened)
         Assert.Equal(reopened.Replace("「X」-", "「X」+").Replace("「K」+", "「K」-"), cleared)
         Assert.Equal({"個別設定の見積品情報をクリアしてよろしいですか？", "個別設定の見積品情報をクリアしました。"}, seen.ToArray())

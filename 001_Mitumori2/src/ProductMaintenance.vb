@@ -274,7 +274,7 @@ Public Class ProductMaintenance
 
     ''' <summary>
     ''' Delete then insert keeps at most one 'U' row per HOT code and leaves 'F' rows alone.
-    ''' ProductMaster.Mit_Flag is not touched here; only MitFlagSet recomputes it.
+    ''' ProductMaster.Mit_Flag is then recomputed by MitFlagSet, so the choice reaches the search and CreateFiles at once.
     ''' </summary>
     Private Sub MitListEdit(HotC As String, EstVal As Integer)
 
@@ -300,5 +300,6 @@ Public Class ProductMaintenance
         MyDataSet.Dispose()
         MyOleDbD.Dispose()
         MyConn.Close()
+        MitFlagSet()
     End Sub
 End Class
