@@ -42,11 +42,8 @@ Public Class RequestTests
             "('3333333010101','4987000000035','2171022F1020','アムロジピン錠5mg「G」','アムロジピン','5mg','PTP100錠',100,20,2000,'G製薬',0,-1)," &
             "('4444444010101','4987000000042','1124017F1020','ゾルC錠0.25mg','ゾルピデム','0.25mg','PTP100錠',100,25,2500,'C製薬',0,0);" &
             "INSERT INTO MEDIS(HOT_Code,UnitNo) VALUES('1111111010101',1),('2222222010101',1),('4444444010101',1);")
-        Dim sp = Mitumori2.My.MyProject.Forms.StartPage
-        sp.lblJanDataDate.Text = "2025/01/10版 読込済"
-        sp.lblNhiDataDate.Text = "2025/01/10版 読込済"
-        sp.lblSelectPrd.Text = "2025/01/11 読込済"
-        sp.lblUsingPeriod.Text = "試用期限：2099/01/01"
+        DataLoad.StartPageShows("2025/01/10版 読込済", "2025/01/10版 読込済", "2025/01/11 読込済")
+        Mitumori2.My.MyProject.Forms.StartPage.lblUsingPeriod.Text = "試用期限：2099/01/01"
     End Sub
 
     Private Shared Function OpenSheet(path As String) As ISheet
