@@ -112,12 +112,14 @@ Public Class ChangePrdEst
         btnCreateData.Enabled = False
         btnBack.Enabled = False
 
-        CreateData()
-
-        ' Turning the button back on without checking is consistent here. A click is only possible
-        ' when at least one box is ticked, and the ticks do not change during the run.
-        btnCreateData.Enabled = True
-        btnBack.Enabled = True
+        Try
+            CreateData()
+        Finally
+            ' Turning the button back on without checking is consistent here. A click is only possible
+            ' when at least one box is ticked, and the ticks do not change during the run.
+            btnCreateData.Enabled = True
+            btnBack.Enabled = True
+        End Try
         prgProgress.Value = 0
         ' Opened only after SaveCrossCalc has been rebuilt.
         ChangePrdEstDet.Show()
@@ -198,6 +200,7 @@ Public Class ChangePrdEst
         Dim Da As New OleDbDataAdapter
         Dim sSql As String = ""
 
+        Try
         'クロス用CrossCalcテーブルの初期化
         prgProgress.Maximum = 5
 
@@ -238,11 +241,28 @@ Public Class ChangePrdEst
 
         cmd.Parameters.Clear()
         ' Adds JAN-only products (HOT_Code '-'). This must run after the HOT insert, because the
-        ' LEFT JOIN ... Is Null skips any JAN already present in SaveCrossCalc. The subquery has
-        ' no SaveCode filter, so JAN-only products come from every saved snapshot, not only the
-        ' chosen ones.
-        cmd.CommandText = "INSERT INTO SaveCrossCalc ( JAN_Code, HOT_Code ) SELECT TT.JAN_Code, TT.HOT_Code FROM (SELECT SaveEstimatePrice.JAN_Code, SaveEstimatePrice.HOT_Code FROM(SaveEstimatePrice) WHERE (((SaveEstimatePrice.HOT_Code)='-')))  AS TT LEFT JOIN SaveCrossCalc ON TT.JAN_Code = SaveCrossCalc.JAN_Code GROUP BY TT.JAN_Code, TT.HOT_Code, SaveCrossCalc.JAN_Code HAVING (((SaveCrossCalc.JAN_Code) Is Null));"
+        ' LEFT JOIN ... Is Null skips any JAN already present in SaveCrossCalc. The subquery is
+        ' filtered by SaveCode like the HOT insert, so JAN-only products come from the chosen
+        ' snapshots only.
+        Select Case i
+            Case 1
+                cmd.CommandText = "INSERT INTO SaveCrossCalc ( JAN_Code, HOT_Code ) SELECT TT.JAN_Code, TT.HOT_Code FROM (SELECT SaveEstimatePrice.JAN_Code, SaveEstimatePrice.HOT_Code FROM(SaveEstimatePrice) WHERE (((SaveEstimatePrice.HOT_Code)='-') AND ((SaveEstimatePrice.SaveCode)=?)))  AS TT LEFT JOIN SaveCrossCalc ON TT.JAN_Code = SaveCrossCalc.JAN_Code GROUP BY TT.JAN_Code, TT.HOT_Code, SaveCrossCalc.JAN_Code HAVING (((SaveCrossCalc.JAN_Code) Is Null));"
+                SetParameters(cmd, CalcCode(1))
+            Case 2
+                cmd.CommandText = "INSERT INTO SaveCrossCalc ( JAN_Code, HOT_Code ) SELECT TT.JAN_Code, TT.HOT_Code FROM (SELECT SaveEstimatePrice.JAN_Code, SaveEstimatePrice.HOT_Code FROM(SaveEstimatePrice) WHERE (((SaveEstimatePrice.HOT_Code)='-') AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?)))  AS TT LEFT JOIN SaveCrossCalc ON TT.JAN_Code = SaveCrossCalc.JAN_Code GROUP BY TT.JAN_Code, TT.HOT_Code, SaveCrossCalc.JAN_Code HAVING (((SaveCrossCalc.JAN_Code) Is Null));"
+                SetParameters(cmd, CalcCode(1), CalcCode(2))
+            Case 3
+                cmd.CommandText = "INSERT INTO SaveCrossCalc ( JAN_Code, HOT_Code ) SELECT TT.JAN_Code, TT.HOT_Code FROM (SELECT SaveEstimatePrice.JAN_Code, SaveEstimatePrice.HOT_Code FROM(SaveEstimatePrice) WHERE (((SaveEstimatePrice.HOT_Code)='-') AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?)))  AS TT LEFT JOIN SaveCrossCalc ON TT.JAN_Code = SaveCrossCalc.JAN_Code GROUP BY TT.JAN_Code, TT.HOT_Code, SaveCrossCalc.JAN_Code HAVING (((SaveCrossCalc.JAN_Code) Is Null));"
+                SetParameters(cmd, CalcCode(1), CalcCode(2), CalcCode(3))
+            Case 4
+                cmd.CommandText = "INSERT INTO SaveCrossCalc ( JAN_Code, HOT_Code ) SELECT TT.JAN_Code, TT.HOT_Code FROM (SELECT SaveEstimatePrice.JAN_Code, SaveEstimatePrice.HOT_Code FROM(SaveEstimatePrice) WHERE (((SaveEstimatePrice.HOT_Code)='-') AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?)))  AS TT LEFT JOIN SaveCrossCalc ON TT.JAN_Code = SaveCrossCalc.JAN_Code GROUP BY TT.JAN_Code, TT.HOT_Code, SaveCrossCalc.JAN_Code HAVING (((SaveCrossCalc.JAN_Code) Is Null));"
+                SetParameters(cmd, CalcCode(1), CalcCode(2), CalcCode(3), CalcCode(4))
+            Case 5
+                cmd.CommandText = "INSERT INTO SaveCrossCalc ( JAN_Code, HOT_Code ) SELECT TT.JAN_Code, TT.HOT_Code FROM (SELECT SaveEstimatePrice.JAN_Code, SaveEstimatePrice.HOT_Code FROM(SaveEstimatePrice) WHERE (((SaveEstimatePrice.HOT_Code)='-') AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?)))  AS TT LEFT JOIN SaveCrossCalc ON TT.JAN_Code = SaveCrossCalc.JAN_Code GROUP BY TT.JAN_Code, TT.HOT_Code, SaveCrossCalc.JAN_Code HAVING (((SaveCrossCalc.JAN_Code) Is Null));"
+                SetParameters(cmd, CalcCode(1), CalcCode(2), CalcCode(3), CalcCode(4), CalcCode(5))
+        End Select
         cmd.ExecuteNonQuery()
+        cmd.Parameters.Clear()
         prgProgress.Value = 2
 
         '商品マスターの情報をHOTコードベースでCalcに追加
@@ -257,23 +277,23 @@ Public Class ChangePrdEst
                 ' snapshot. The query does not order them, so any one of them may supply the
                 ' values. The Is Null test only works because this step runs after the
                 ' ProductMaster step.
-                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=?));"
+                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                 SetParameters(cmd, CalcCode(1))
                 cmd.ExecuteNonQuery()
             Case 2
-                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?));"
+                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                 SetParameters(cmd, CalcCode(1), CalcCode(2))
                 cmd.ExecuteNonQuery()
             Case 3
-                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?));"
+                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                 SetParameters(cmd, CalcCode(1), CalcCode(2), CalcCode(3))
                 cmd.ExecuteNonQuery()
             Case 4
-                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?));"
+                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                 SetParameters(cmd, CalcCode(1), CalcCode(2), CalcCode(3), CalcCode(4))
                 cmd.ExecuteNonQuery()
             Case 5
-                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?));"
+                cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.Sales_Name = [SaveEstimatePrice]![Sales_Name], SaveCrossCalc.GEFlag = [SaveEstimatePrice]![GEFlag], SaveCrossCalc.Distribution_Company = [SaveEstimatePrice]![Distribution_Company], SaveCrossCalc.Manufacture_Company = [SaveEstimatePrice]![Manufacture_Company], SaveCrossCalc.Comp_Name = [SaveEstimatePrice]![Comp_Name], SaveCrossCalc.Standard = [SaveEstimatePrice]![Standard], SaveCrossCalc.Package = [SaveEstimatePrice]![Package], SaveCrossCalc.Pac_TotalNo = [SaveEstimatePrice]![Pac_TotalNo], SaveCrossCalc.CodeBook = [SaveEstimatePrice]![Sales_Name] & ' ' & [SaveEstimatePrice]![Comp_Name] & ' ' & [SaveEstimatePrice]![Distribution_Company] WHERE (((SaveCrossCalc.Sales_Name) Is Null) AND ((SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=? Or (SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                 SetParameters(cmd, CalcCode(1), CalcCode(2), CalcCode(3), CalcCode(4), CalcCode(5))
                 cmd.ExecuteNonQuery()
         End Select
@@ -300,7 +320,7 @@ Public Class ChangePrdEst
                     ' follow. Each statement writes the _0k columns with CalcCode(k) as its
                     ' parameter. The suffix and the index must change together, or one snapshot's
                     ' data lands in another's column.
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1))
                     cmd.ExecuteNonQuery()
                     ' JAN-keyed counterpart. It only uses estimate rows whose HOT_Code is '-', so
@@ -311,10 +331,10 @@ Public Class ChangePrdEst
                 ' Each Case repeats the statements of the smaller Cases and adds the pair for the
                 ' new index. An edit to one SQL text has to be copied to every Case that holds it.
                 Case 2
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(2))
                     cmd.ExecuteNonQuery()
                     cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.JAN_Code = SaveEstimatePrice.JAN_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)='-'));"
@@ -324,13 +344,13 @@ Public Class ChangePrdEst
                     SetParameters(cmd, CalcCode(2))
                     cmd.ExecuteNonQuery()
                 Case 3
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(2))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(3))
                     cmd.ExecuteNonQuery()
                     cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.JAN_Code = SaveEstimatePrice.JAN_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)='-'));"
@@ -343,16 +363,16 @@ Public Class ChangePrdEst
                     SetParameters(cmd, CalcCode(3))
                     cmd.ExecuteNonQuery()
                 Case 4
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(2))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(3))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_04 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_04 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_04 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_04 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_04 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_04 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_04 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_04 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(4))
                     cmd.ExecuteNonQuery()
                     cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.JAN_Code = SaveEstimatePrice.JAN_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)='-'));"
@@ -369,19 +389,19 @@ Public Class ChangePrdEst
                     cmd.ExecuteNonQuery()
 
                 Case 5
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(2))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(3))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_04 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_04 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_04 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_04 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_04 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_04 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_04 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_04 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(4))
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_05 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_05 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_05 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_05 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1));"
+                    cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.HOT_Code = SaveEstimatePrice.HOT_Code SET SaveCrossCalc.EstPrice_05 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_05 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_05 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_05 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(5))
                     cmd.ExecuteNonQuery()
                     cmd.CommandText = "UPDATE SaveCrossCalc INNER JOIN SaveEstimatePrice ON SaveCrossCalc.JAN_Code = SaveEstimatePrice.JAN_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.Rank)=1) AND ((SaveEstimatePrice.HOT_Code)='-'));"
@@ -415,7 +435,7 @@ Public Class ChangePrdEst
                 Case 1
                     ' The join order is reversed from the winning-bid mode, but SET still writes
                     ' only SaveCrossCalc columns.
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     ' Parameter order is SaveCode first and WS_Code second, matching the two "?"
                     ' marks. The combo value is sent as text.
                     SetParameters(cmd, CalcCode(1), cmbWsSelect.SelectedValue)
@@ -424,10 +444,10 @@ Public Class ChangePrdEst
                     SetParameters(cmd, CalcCode(1), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
                 Case 2
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(2), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
                     cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.JAN_Code = SaveCrossCalc.JAN_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)='-'));"
@@ -438,13 +458,13 @@ Public Class ChangePrdEst
                     cmd.ExecuteNonQuery()
 
                 Case 3
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(2), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(3), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
                     cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.JAN_Code = SaveCrossCalc.JAN_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)='-'));"
@@ -457,16 +477,16 @@ Public Class ChangePrdEst
                     SetParameters(cmd, CalcCode(3), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
                 Case 4
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(2), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(3), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_04 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_04 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_04 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_04 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_04 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_04 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_04 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_04 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(4), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
                     cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.JAN_Code = SaveCrossCalc.JAN_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)='-'));"
@@ -483,19 +503,19 @@ Public Class ChangePrdEst
                     cmd.ExecuteNonQuery()
 
                 Case 5
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_01 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_01 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_01 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_01 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(1), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_02 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_02 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_02 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_02 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(2), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_03 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_03 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_03 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_03 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(3), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_04 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_04 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_04 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_04 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_04 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_04 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_04 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_04 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(4), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_05 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_05 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_05 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_05 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?));"
+                    cmd.CommandText = "UPDATE SaveEstimatePrice INNER JOIN SaveCrossCalc ON SaveEstimatePrice.HOT_Code = SaveCrossCalc.HOT_Code SET SaveCrossCalc.EstPrice_05 = [SaveEstimatePrice]![EstimatePrice], SaveCrossCalc.Rank_05 = [SaveEstimatePrice]![Rank], SaveCrossCalc.Ratio_05 = [SaveEstimatePrice]![ProfitRatio], SaveCrossCalc.WsName_05 = [SaveEstimatePrice]![WS_Name] WHERE (((SaveEstimatePrice.SaveCode)=?) AND ((SaveEstimatePrice.WS_Code)=?) AND ((SaveEstimatePrice.HOT_Code)<>'-'));"
                     SetParameters(cmd, CalcCode(5), cmbWsSelect.SelectedValue)
                     cmd.ExecuteNonQuery()
 
@@ -519,9 +539,11 @@ Public Class ChangePrdEst
             ' Same last progress step as in the winning-bid branch.
             prgProgress.Value = 5
         End If
+        Finally
         Ds.Dispose()
         Da.Dispose()
         cnt.Close()
+        End Try
     End Sub
 
     Private Sub chbData_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chbData_01.CheckedChanged
