@@ -400,6 +400,7 @@ Public Class CreateFiles
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsBook)
         xlsApp.Quit()
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp)
+        xlsApp = Nothing
 
         pgbCreate.Value = pgbCreate.Maximum
 
