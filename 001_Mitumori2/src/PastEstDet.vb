@@ -723,6 +723,7 @@ Public Class PastEstDet
         ' CreateObject starts a new Excel instance, so Excel must be installed on the machine.
         xlsApp = CreateObject("Excel.Application")
 
+        Try
         'ブックを開く
         xlsBook = xlsApp.Workbooks.Add()                        'ブックを追加
         'シートを開く
@@ -732,7 +733,7 @@ Public Class PastEstDet
         xlsBook.Application.Visible = False
 
         Dim CNT As Integer = 0
-        Dim KKK As String = ""
+        Dim KKK As String = "K"
 
         ' Rows 1 and 2 hold the title and the run label, row 3 the merged wholesaler names, and
         ' row 4 the column captions. CNT ends at 4, so data starts on row 5.
@@ -786,8 +787,8 @@ Public Class PastEstDet
             xlsSheet.Columns("L").NumberFormatLocal = "#,##"
             xlsSheet.Columns("M").NumberFormatLocal = "0.00"
             xlsSheet.Columns("N").NumberFormatLocal = "##"
-            ' KKK ends as the last column letter of the highest block written. It stays empty when
-            ' CodeCount is 0.
+            ' KKK ends as the last column letter of the highest block written. It stays "K", the
+            ' last product column, when CodeCount is 0.
             KKK = "N"
         End If
 
@@ -972,11 +973,11 @@ Public Class PastEstDet
 
                 ' NP rows are shaded light green and NPC rows light pink across columns A to F, as
                 ' the grid does.
-                If dr.Item("GEFlag") = "NP" Then
+                If dr.Item("GEFlag").ToString() = "NP" Then
                     xlsSheet.Range(xlsSheet.Cells(CNT, 1), xlsSheet.Cells(CNT, 6)).Interior.Color = Color.LightGreen
                 End If
 
-                If dr.Item("GEFlag") = "NPC" Then
+                If dr.Item("GEFlag").ToString() = "NPC" Then
                     xlsSheet.Range(xlsSheet.Cells(CNT, 1), xlsSheet.Cells(CNT, 6)).Interior.Color = Color.LightPink
                 End If
 
@@ -1213,6 +1214,14 @@ Public Class PastEstDet
         xlsApp.DisplayAlerts = True
         xlsApp.Quit()
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp)
+
+        Catch
+            'エラー時もExcelを保存せずに終了し解放
+            xlsApp.DisplayAlerts = False
+            xlsApp.Quit()
+            System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp)
+            Throw
+        End Try
 
     End Sub
 
