@@ -107,6 +107,7 @@ Public Class ResultFileOut
 
         PgbCounter = 0
 
+        Try
         Call CreateEXCELFile1(lblEstResultList.Text)
 
         ' The bar is set full before the message because the loop does not always reach Maximum,
@@ -115,10 +116,12 @@ Public Class ResultFileOut
         MsgBox("ファイル作成、終了しました。")
         pgbCreate.Value = 0
 
+        Finally
         btnCreateFile1.Enabled = True
         btnCreateFile2.Enabled = True
         btnCreateFile3.Enabled = True
         btnBack.Enabled = True
+        End Try
 
 
     End Sub
@@ -147,16 +150,19 @@ Public Class ResultFileOut
 
         PgbCounter = 0
 
+        Try
         Call CreateEXCELFile2("PRD", lblEstResultProduct.Text)
 
         pgbCreate.Value = pgbCreate.Maximum
         MsgBox("ファイル作成、終了しました。")
         pgbCreate.Value = 0
 
+        Finally
         btnCreateFile1.Enabled = True
         btnCreateFile2.Enabled = True
         btnCreateFile3.Enabled = True
         btnBack.Enabled = True
+        End Try
 
 
     End Sub
@@ -185,6 +191,7 @@ Public Class ResultFileOut
 
         PgbCounter = 0
 
+        Try
         ' An empty code label marks an unused slot. Each filled slot produces one file, named by
         ' its lblWSName label.
         If lblCode_WS01.Text <> "" Then
@@ -222,10 +229,12 @@ Public Class ResultFileOut
         MsgBox("ファイル作成、終了しました。")
         pgbCreate.Value = 0
 
+        Finally
         btnCreateFile1.Enabled = True
         btnCreateFile2.Enabled = True
         btnCreateFile3.Enabled = True
         btnBack.Enabled = True
+        End Try
 
 
     End Sub
@@ -534,6 +543,7 @@ Public Class ResultFileOut
 
         ' Centres the wholesaler name row and the column header row together, from column A to the
         ' last slot in use.
+        If strSheetNm = "" Then strSheetNm = "K"
         cellrange = "A" + (i - 1).ToString() + ":" + strSheetNm + i.ToString()  'ヘッダータイトルのセルを中央寄せ
         ' xlVAlignCenter has the same numeric value as xlHAlignCenter, so this sets horizontal
         ' centring.
@@ -752,8 +762,10 @@ Public Class ResultFileOut
 
         ' The folder in FilePathEX is not created here, so it must already exist for SaveAs to
         ' succeed.
+        Try
         xlsBook.SaveAs(FilePathEX & "\" & WsName, ExcelFormat) 'ファイル名を指定して保存
         '20161009 >>>>>>>>>>>>>>>>
+        Finally
 
         System.Runtime.InteropServices.Marshal.ReleaseComObject(border) '終了作業
         ' Range and Borders are released before the sheet, the sheet before the workbook, and the
@@ -767,6 +779,8 @@ Public Class ResultFileOut
 
         xlsApp.Quit()                                               '終了作業
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp) '終了作業
+        xlsApp = Nothing
+        End Try
 
     End Sub
 
@@ -871,7 +885,7 @@ Public Class ResultFileOut
 
         ElseIf WsCode = "PRD" Then '各品目の該当卸
 
-            xlsSheet.Cells(i, 1) = Mid(WsName, 7, Len(WsName) - 6) + " 様 品目別落札状況"
+            xlsSheet.Cells(i, 1) = "品目別落札状況"
 
             xlsSheet.Cells(i + 1, 1) = "集計日 ： " + Mid(lblCalcDate.Text, 1, 10)    '集計日Excelに記入
 
@@ -1004,8 +1018,9 @@ Public Class ResultFileOut
 
         xlsApp.DisplayAlerts = False                  '警告メッセージを出さない 上書き保存の時に必要
 
+        Try
         xlsBook.SaveAs(FilePathEX & "\" & WsName, ExcelFormat)    'ファイル名を指定して保存
-
+        Finally
 
         System.Runtime.InteropServices.Marshal.ReleaseComObject(border) '終了作業
         System.Runtime.InteropServices.Marshal.ReleaseComObject(cell)   '終了作業
@@ -1015,6 +1030,8 @@ Public Class ResultFileOut
         xlsApp.DisplayAlerts = True
         xlsApp.Quit()                                               '終了作業
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp) '終了作業
+        xlsApp = Nothing
+        End Try
 
     End Sub
 
