@@ -147,10 +147,14 @@ Public Class ResultSave
 
         'Access接続
         myCnn = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=C:\Mitumori2\DB\Mitumori.accdb")
+        Dim myTrn As OleDbTransaction = Nothing
+        Try
         myCnn.Open()
+        myTrn = myCnn.BeginTransaction()
 
         'コマンドオブジェクト（データ処理）
         myCmd = myCnn.CreateCommand()
+        myCmd.Transaction = myTrn
 
         If SE_Flag = "S" Then
             '新規または差換え
@@ -219,6 +223,30 @@ Public Class ResultSave
             myCmd.ExecuteNonQuery()
             myCmd.Parameters.Clear()
         End If
+
+            myTrn.Commit()
+        Catch ex As Exception
+            If myTrn IsNot Nothing Then
+                Try
+                    myTrn.Rollback()
+                Catch
+                End Try
+            End If
+            myCnn.Close()
+            dataSet.Dispose()
+            dataAdapter.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            '変更ボタンを使えるようにする
+            btnBack.Enabled = True
+            btnEditdone.Enabled = True
+            btnDataSave_1.Enabled = True
+            btnDataSave_2.Enabled = True
+            btnDataSave_3.Enabled = True
+            btnDataSave_4.Enabled = True
+            btnDataSave_5.Enabled = True
+            Call SaveButtonControll()
+            Exit Sub
+        End Try
 
         dataSet.Dispose()
         dataAdapter.Dispose()
@@ -294,7 +322,14 @@ Public Class ResultSave
             btnEditComment_5.Enabled = False
         Else
             ' SaveButtonControll sets captions, colors and the edit buttons only. It never changes
-            ' Enabled on the save buttons, so they stay as the last caller left them.
+            ' Enabled on the save buttons, so they are enabled here unless a description edit is open.
+            If Not btnEditdone.Visible Then
+                btnDataSave_1.Enabled = True
+                btnDataSave_2.Enabled = True
+                btnDataSave_3.Enabled = True
+                btnDataSave_4.Enabled = True
+                btnDataSave_5.Enabled = True
+            End If
             Call SaveButtonControll()
         End If
 

@@ -107,6 +107,10 @@ Namespace Global.System.Data.OleDb
             Return New OleDbCommand("", Me)
         End Function
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction With {.Sqlite = Sqlite.BeginTransaction()}
+        End Function
+
         ''' <summary>A table's columns in order, each as {name, declared type in upper case}.</summary>
         Friend Function ColumnsOf(table As String) As List(Of String())
             Dim cols As List(Of String()) = Nothing
@@ -155,6 +159,19 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    ''' <summary>A transaction on the SQLite connection: every statement of the connection runs in it.</summary>
+    Friend Class OleDbTransaction
+        Friend Sqlite As SqliteTransaction
+
+        Public Sub Commit()
+            Sqlite.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Sqlite.Rollback()
+        End Sub
+    End Class
+
     Friend Class OleDbParameter
         Public Property ParameterName As String
         Public Property Value As Object
@@ -179,6 +196,7 @@ Namespace Global.System.Data.OleDb
 
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
