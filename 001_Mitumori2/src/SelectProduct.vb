@@ -119,6 +119,7 @@ Public Class SelectProduct
             btnFileCheck.Enabled = False
             btnBack.Enabled = False
 
+            Try
             ' The progress maximum is the total byte size of the listed files. lblFileVol_00 must
             ' hold a number, which FileNameCheck writes.
             pgbLoad.Maximum = CLng(lblFileVol_00.Text)
@@ -205,15 +206,16 @@ Public Class SelectProduct
 
             MsgBox("読込終了しました。")
 
-            btnDataLoad.Enabled = True
-            btnProductEdit.Enabled = True
-            btnFileCheck.Enabled = True
-            btnBack.Enabled = True
-
-
             ' Reset to zero because ExcelCSVLoad adds to the current Value. Otherwise the next run
             ' would start from where this one ended.
             pgbLoad.Value = 0
+
+            Finally
+                btnDataLoad.Enabled = True
+                btnProductEdit.Enabled = True
+                btnFileCheck.Enabled = True
+                btnBack.Enabled = True
+            End Try
 
         End If
 
@@ -532,6 +534,7 @@ Public Class SelectProduct
         cn.Open()
         cmd = cn.CreateCommand()
 
+        Try
 
         Dim mstcon As OleDbConnection
         Dim SheetName As String
@@ -548,9 +551,12 @@ Public Class SelectProduct
             Dim xlapp As Microsoft.Office.Interop.Excel.Application
             Dim xlbook As Microsoft.Office.Interop.Excel.Workbook
             Dim xlsheet As Microsoft.Office.Interop.Excel.Worksheet
+            xlbook = Nothing
+            xlsheet = Nothing
 
             xlapp = CreateObject("Excel.Application")
 
+            Try
             xlapp.Workbooks.Open(FileLocation & "\" & FileName, 0)
             ' Dir returns the bare file name, which is the key the opened workbook is listed under
             ' in Workbooks.
@@ -562,10 +568,16 @@ Public Class SelectProduct
 
             ' Excel is closed and released before the OLE DB read. Only the sheet name is carried
             ' over.
-            xlbook.Close()
+            Finally
+            If xlsheet IsNot Nothing Then Marshal.ReleaseComObject(xlsheet)
+            If xlbook IsNot Nothing Then
+                xlbook.Close()
+                Marshal.ReleaseComObject(xlbook)
+            End If
             xlapp.Quit()
             Marshal.ReleaseComObject(xlapp)
             xlapp = Nothing
+            End Try
 
             ' No HDR setting is given, so the Excel provider's default applies: the first sheet
             ' row becomes the column names, and its cells are not checked as data.
@@ -582,7 +594,7 @@ Public Class SelectProduct
                 "Extended Properties=""Text;HDR=NO;FMT=Delimited;""")
 
             '↓↓　CSVのみ  使用　↓↓
-            SheetName = "Select * From " & FileName
+            SheetName = "Select * From [" & FileName & "]"
             DaExcel = New OleDb.OleDbDataAdapter(SheetName, mstcon)
             DaExcel.Fill(dsExcel)
         End If
@@ -690,6 +702,7 @@ Public Class SelectProduct
         dsExcel.Dispose()
         DaExcel.Dispose()
 
+        Finally
         '終了処理
         cmd.Dispose()
         wkdst.Dispose()
@@ -697,6 +710,7 @@ Public Class SelectProduct
 
         wkDa.Dispose()
         cn.Close()
+        End Try
     End Sub
 
     Private Sub ExcelLoad(FileName As String, LoadRatio As Double)
