@@ -53,10 +53,10 @@ Public Class Search
 
         Catch ex As Exception
 
-            ' Only Err.Number 6 gets the install message. Every other failure gets the generic
-            ' one. In both cases End stops the program at once, without the usual form closing
-            ' events.
-            If Err.Number = 6 Then
+            ' Only an unregistered provider (InvalidOperationException) gets the install message.
+            ' Every other failure gets the generic one. In both cases End stops the program at
+            ' once, without the usual form closing events.
+            If TypeOf ex Is InvalidOperationException Then
                 MsgBox("同梱の「AccessDatabaseEngine.exe」をインストールしてください。")
             Else
                 MsgBox("データベースのエラーです。プログラムの継続はできません。")
