@@ -972,11 +972,11 @@ Public Class ChangePrdEstDet
                 xlsSheet.Cells(EXlineCount, 8) = row("Package")
                 xlsSheet.Cells(EXlineCount, 9) = row("Pac_TotalNo")
 
-                If row("GEFlag") = "NP" Then
+                If row("GEFlag").ToString() = "NP" Then
                     ' Colours A–F, the same six cells the grid colours for NP and NPC.
                     xlsSheet.Range(xlsSheet.Cells(EXlineCount, 1), xlsSheet.Cells(EXlineCount, 6)).Interior.Color = Color.LightGreen
                 End If
-                If row("GEFlag") = "NPC" Then
+                If row("GEFlag").ToString() = "NPC" Then
                     xlsSheet.Range(xlsSheet.Cells(EXlineCount, 1), xlsSheet.Cells(EXlineCount, 6)).Interior.Color = Color.LightPink
                 End If
 

@@ -319,10 +319,10 @@ Public Class UnitProfit
                 xlsSheet.Cells(i, 15) = row("WS_Name")
                 ' Only NP and NPC rows are filled across columns A to O, matching the colours in
                 ' dgvPrdData_CellFormatting. Other rows get no fill.
-                If row("GEFlag") = "NP" Then
+                If row("GEFlag").ToString() = "NP" Then
                     xlsSheet.Range(xlsSheet.Cells(i, 1), xlsSheet.Cells(i, 15)).Interior.Color = Drawing.Color.LightGreen
                 End If
-                If row("GEFlag") = "NPC" Then
+                If row("GEFlag").ToString() = "NPC" Then
                     xlsSheet.Range(xlsSheet.Cells(i, 1), xlsSheet.Cells(i, 15)).Interior.Color = Drawing.Color.LightPink
                 End If
                 ' The first data row is sheet row 4, so i runs 3 ahead of the row count and would
