@@ -1124,6 +1124,7 @@ Public Class ChangePrdEstDet
         xlsApp.DisplayAlerts = True
         xlsApp.Quit()
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp)
+        xlsApp = Nothing
     End Sub
 
     Private Sub btnHelp_Click(sender As System.Object, e As System.EventArgs) Handles btnHelp.Click

@@ -710,6 +710,7 @@ Public Class CollectFiles
         ' Excel is quit and released here, before the sheet is read through OLE DB.
         xlsApp.Quit()
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp)
+        xlsApp = Nothing
 
         ' The sheet is addressed as [name$]. With the provider's default header setting, the first
         ' sheet row is taken as column names, so data starts on the second row. Columns are used

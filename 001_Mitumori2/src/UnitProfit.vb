@@ -399,6 +399,7 @@ Public Class UnitProfit
         xlsApp.Quit()
         'アプリケーションの参照カウントをゼロ
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp)
+        xlsApp = Nothing
         prgCreateFile.Value = prgCreateFile.Maximum
         MsgBox("Excel出力が完了しました。", MsgBoxStyle.OkOnly)
         prgCreateFile.Value = 0
