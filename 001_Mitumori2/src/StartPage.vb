@@ -178,7 +178,7 @@ Public Class StartPage
             objCon.Close()
         Catch ex As Exception
 
-            If Err.Number = 6 Then
+            If TypeOf ex Is InvalidOperationException Then
                 MsgBox("同梱の「AccessDatabaseEngine.exe」をインストールしてください。")
             Else
                 MsgBox("データベースのエラーです。プログラムの継続はできません。")
