@@ -201,6 +201,9 @@ Public Class RequestTests
                 sp.lblCalcDate.Text = "2025/02/01 集計"
                 Dim f = Mitumori2.My.MyProject.Forms.ResultSave
                 WhileOpen(f, Sub()
+                                 ' Over 200 characters the save buttons are off; a shorter description turns them on again.
+                                 f.txtExplanation.Text = New String("あ"c, 201)
+                                 Assert.False(f.btnDataSave_1.Enabled)
                                  f.txtExplanation.Text = "初回"
                                  Ui.Click(f.btnDataSave_1)
                                  Ui.Click(f.btnEditComment_1)

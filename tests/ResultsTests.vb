@@ -111,11 +111,15 @@ Public Class ResultsTests
         Assert.Equal("アムロジピン錠5mg「沢井」", Cell(b, "C4"))
         Assert.Equal("", Cell(b, "C5"))
         Assert.Equal({"ベータ商事", "アルファ薬品"}, {Cell(c, "O4"), Cell(c, "O5")})
+        Assert.Equal("品目別落札状況", Cell(c, "A1"))
     End Sub
 
     <Fact>
     Public Sub ChangePrdEst_ShowsPricesAcrossTallies()
         InHub(Sub()
+                  ' Two products known only by JAN (HOT_Code '-'), one in each saved tally.
+                  Sql("INSERT INTO SaveEstimatePrice (WS_Code, WS_Name, HOT_Code, JAN_Code, Sales_Name, Comp_Name, EstimatePrice, Rank, SaveCode) VALUES " &
+                      "('W0001', 'アルファ薬品', '-', '4987000000103', 'ヨクイニン錠', 'ヨクイニンエキス', 500, 1, 'S00001'), ('W0002', 'ベータ商事', '-', '4987000000110', 'ケイヒ末', 'ケイヒ', 700, 1, 'S00002')")
                   OnceShown(F.ChangePrdEst, Sub()
                                                 Dim c = F.ChangePrdEst
                                                 c.chbData_01.Checked = True
@@ -132,6 +136,17 @@ Public Class ResultsTests
                                                     Assert.Equal({"1,280", "アルファ薬品", "1,290", "ガンマ医薬"},
                                                                  {row.Cells("EstPrice_01").Value, row.Cells("WsName_01").Value, row.Cells("EstPrice_02").Value, row.Cells("WsName_02").Value})
                                                     d.txtProduct.Text = "該当なし"
+                                                    d.btnSearch.PerformClick()
+                                                    Assert.Equal("Hitしませんでした。", d.lblHitCaution.Text)
+                                                    ' A JAN-only product has a price only in the tally that holds it, and only the ticked tallies' products are listed.
+                                                    d.txtProduct.Text = "ヨクイニン"
+                                                    d.btnSearch.PerformClick()
+                                                    Assert.Equal({"", "500"}, {Convert.ToString(d.dgvData.Rows(2).Cells("EstPrice_01").Value), Convert.ToString(d.dgvData.Rows(2).Cells("EstPrice_02").Value)})
+                                                    d.btnBack.PerformClick()
+                                                    c.chbData_02.Checked = False
+                                                    c.btnCreateData.PerformClick()
+                                                    d = F.ChangePrdEstDet
+                                                    d.txtProduct.Text = "ヨクイニン"
                                                     d.btnSearch.PerformClick()
                                                     Assert.Equal("Hitしませんでした。", d.lblHitCaution.Text)
                                                 Finally
@@ -173,6 +188,8 @@ Public Class ResultsTests
     <Fact>
     Public Sub PastEstDet_EachSortRadioOrdersByItsOwnColumn()
         Dim seen = InHub(Sub()
+                             ' A saved product with no GEFlag is exported unfilled.
+                             Sql("UPDATE SaveEstimateCalc SET GEFlag = NULL WHERE JAN_Code = '4987000000042'")
                              OnceShown(F.PastEst, Sub()
                                                       OnceShown(F.PastEstDet, Sub()
                                                                                   Dim d = F.PastEstDet

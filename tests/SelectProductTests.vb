@@ -35,7 +35,7 @@ Public Class SelectProductTests
                 Dim d As String = DataLoad.Folder("品目特定")
                 For Each old As String In IO.Directory.GetFiles(d) : IO.File.Delete(old) : Next
                 ' A HOT code, a receipt code and a line that is no code, in the ANSI (Shift_JIS) text of such lists.
-                IO.File.WriteAllText(IO.Path.Combine(d, "list1.csv"), "1234567010101" & vbCrLf & "620000004" & vbCrLf & "在庫確認用メモ" & vbCrLf, Text.Encoding.GetEncoding(932))
+                IO.File.WriteAllText(IO.Path.Combine(d, "list 1.csv"), "1234567010101" & vbCrLf & "620000004" & vbCrLf & "在庫確認用メモ" & vbCrLf, Text.Encoding.GetEncoding(932))
                 ' A JAN code and a price code under a header row.
                 Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook()
                 Dim sh = wb.CreateSheet("品目")
@@ -57,7 +57,7 @@ Public Class SelectProductTests
 
         Dim today As String = Date.Today.ToString("yyyy\/MM\/dd")
         Assert.Equal({"見積品目特定データを読込んでよろしいですか？", "読込終了しました。"}, seen.ToArray())
-        Assert.Equal("list2.xls,list1.csv," & today & " 読込済," & today & " 読込済", shown)
+        Assert.Equal("list2.xls,list 1.csv," & today & " 読込済," & today & " 読込済", shown)
         Assert.Equal(today, Sql("SELECT DataDate FROM DataDate WHERE Class = 'PRD';").Rows(0)(0))
         Assert.Equal(4L, Sql("SELECT count(*) FROM InputedCode_TEMP;").Rows(0)(0))
         Assert.Equal("1234567010101,1234567010102,2345678010101,3456789010101,4567890010101", Flags("Mit_Flag"))
