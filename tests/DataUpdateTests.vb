@@ -1,5 +1,5 @@
 ''' <summary>
-''' DataUpdate's two loads as a user runs them (issue 10): packaging, prices, packaging again; and the
+''' DataUpdate's two loads as a user runs them: packaging, prices, packaging again; and the
 ''' two mended rules: a file with a wrong header is refused, the 錠 sum counts the number at the start.
 ''' </summary>
 Public Class DataUpdateTests
@@ -37,7 +37,7 @@ Public Class DataUpdateTests
 
         Assert.Equal({"「包装データ」読込完了", "「薬価基準」読込完了", "「包装データ」読込完了"}, seen.Where(Function(s) s.Contains("完了")).ToArray())
         Assert.Equal("2025/04/01版 読込済,2025/04/01版 読込済,2025/04/01版 読込済,2025/04/01版 読込済", labels)
-        ' one packaging and one price load: the generic name can be searched (issue 18)
+        ' one packaging and one price load: the generic name can be searched
         Assert.Contains("ロキソプロフェンナトリウム水和物", codeBook)
         Dim rows As New List(Of String)
         For Each r As DataRow In Sql("SELECT HOT_Code, NHI, TT_NHI, GEFlag, Comp_Name FROM ProductMaster ORDER BY HOT_Code;").Rows

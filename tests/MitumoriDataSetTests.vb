@@ -1,4 +1,4 @@
-''' <summary>The program's typed DataSet MitumoriDataSet over its database (issue 6).</summary>
+''' <summary>The program's typed DataSet MitumoriDataSet over its database.</summary>
 Public Class MitumoriDataSetTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>The database stand-in (issue 4): the programs' Access SQL run as written over SQLite.</summary>
+''' <summary>The database stand-in: the programs' Access SQL run as written over SQLite.</summary>
 Public Class OleDbTests
 
     Private Const ViewDb As String = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=C:\Mitumori2\DB\Mitumori_View.accdb"

@@ -2,7 +2,7 @@ Imports NPOI.SS.UserModel
 Imports NPOI.XSSF.UserModel
 
 ''' <summary>
-''' The request and tally jobs as a user meets them (issues 12 and 13): CreateFiles writes one request
+''' The request and tally jobs as a user meets them: CreateFiles writes one request
 ''' workbook per wholesaler, CollectFiles reads the answers back, ranks and tallies them, ResultSave keeps
 ''' the tally under a code with a description.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Choosing the products to ask estimates for (issue 11): product lists read by SelectProduct, and
+''' Choosing the products to ask estimates for: product lists read by SelectProduct, and
 ''' single products ticked and unticked in ProductMaintenance.
 ''' </summary>
 Public Class SelectProductTests
@@ -96,7 +96,7 @@ Public Class SelectProductTests
             End Sub, "Yes", "OK")
 
         Assert.Equal("ロキソプロフェン錠60mg「K」-100|ニトロ錠0.3mg「X」+100,ニトロ錠0.3mg「X」+200", found)
-        ' both choices reach Mit_Flag, which CreateFiles counts, without reopening the form (issue 19)
+        ' both choices reach Mit_Flag, which CreateFiles counts, without reopening the form
         Assert.Equal("1234567010101,2345678020101", stored)
         Assert.Equal("ケトプロフェンテープ20mg「V」-100,ゾルピデム錠5mg「T」-100,ニトロ錠0.3mg「X」+100,ニトロ錠0.3mg「X」-200,ブロチゾラム錠0.25mg「U」-100,ロキソプロフェン錠60mg「K」+100,ロキソプロフェン錠60mg「Z」-100", reopened)
         Assert.Equal(reopened.Replace("「X」-", "「X」+").Replace("「K」+", "「K」-"), cleared)

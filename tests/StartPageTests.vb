@@ -1,5 +1,5 @@
 ''' <summary>
-''' The start page's ID, trial and usage period (issue 9): a first start opens a month's trial, and an
+''' The start page's ID, trial and usage period: a first start opens a month's trial, and an
 ''' ID reset made by CodeReset is what the next start reads.
 ''' </summary>
 Public Class StartPageTests
