@@ -232,9 +232,6 @@ Public Class ResultSave
                 Catch
                 End Try
             End If
-            myCnn.Close()
-            dataSet.Dispose()
-            dataAdapter.Dispose()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             '変更ボタンを使えるようにする
             btnBack.Enabled = True
@@ -246,11 +243,11 @@ Public Class ResultSave
             btnDataSave_5.Enabled = True
             Call SaveButtonControll()
             Exit Sub
-        End Try
-
+        Finally
         dataSet.Dispose()
         dataAdapter.Dispose()
         myCnn.Close()
+        End Try
 
         '保管済み情報を取得
         Call SavedInformationGet()
