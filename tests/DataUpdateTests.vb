@@ -1,6 +1,6 @@
 ''' <summary>
 ''' DataUpdate's two loads as a user runs them: packaging, prices, packaging again; and the
-''' two mended rules: a file with a wrong header is refused, the 錠 sum counts the number at the start.
+''' rules mended since: a file with a wrong header is refused, every Standard gives a quantity.
 ''' </summary>
 Public Class DataUpdateTests
 
@@ -81,17 +81,23 @@ Public Class DataUpdateTests
     End Sub
 
     <Fact>
-    Public Sub TheTabletSumCountsTheNumberThatStartsTheStandard()
+    Public Sub EveryStandardGivesAQuantity()
         Ui.Run(Sub()
                    Sql("DELETE FROM MEDIS; DELETE FROM DataDate;")
                    DataLoad.StartPageShows(DataLoad.NotLoaded, DataLoad.NotLoaded, DataLoad.NotLoaded)
+                   ' The 錠 sum counts the number that starts the Standard, also past 35 characters; a
+                   ' letter before the unit, a blank unit and a Standard without digits give 1.
                    DataLoad.WritePackaging("MEDIS20250401.txt", "ＪＡＮコード",
-                       DataLoad.Line("2345678010101", "1149019F1030", "620000002", "ロキソプロフェン錠60mg「Z」", "10錠/20錠", "10", "錠", "D"))
+                       DataLoad.Line("2345678010101", "1149019F1030", "620000002", "ロキソプロフェン錠60mg「Z」", "10錠/20錠", "10", "錠", "D"),
+                       DataLoad.Line("2345678010102", "1149019F1030", "620000002", "ロキソプロフェン錠60mg「Z」", New String("A"c, 36) & "10錠/20錠", "10", "錠", "D"),
+                       DataLoad.Line("2345678010103", "1149019F1030", "620000002", "ロキソプロフェン錠60mg「Z」", "X錠", "10", "錠", "D"),
+                       DataLoad.Line("2345678010104", "1149019F1030", "620000002", "ロキソプロフェン錠60mg「Z」", "60mg", "10", "", "D"),
+                       DataLoad.Line("2345678010105", "1149019F1030", "620000002", "ロキソプロフェン錠60mg「Z」", "錠", "10", "錠", "D"))
                    Dim f = Mitumori2.My.MyProject.Forms.DataUpdate
                    WhileOpen(f, Sub() Ui.Click(f.btnLoadJAN))
                End Sub, "Yes", "OK")
 
-        Assert.Equal(30.0, CDbl(Sql("SELECT UnitNo FROM MEDIS;").Rows(0)(0)))
+        Assert.Equal("30.0 30.0 1.0 1.0 1.0", Sql("SELECT group_concat(UnitNo, ' ') FROM (SELECT UnitNo FROM MEDIS ORDER BY HOT_Code);").Rows(0)(0))
     End Sub
 End Class
 

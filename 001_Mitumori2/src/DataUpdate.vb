@@ -352,7 +352,9 @@ Public Class DataUpdate
         Dim Package2 As String = ""
         Dim Package4 As String = ""
         Dim Pac_TotalNo As Double = 0
-        Dim strRange(35) As String
+        ' The tablet sum below fills one slot per character of Standard, which the MEDIS column
+        ' holds up to 80 characters of.
+        Dim strRange(80) As String
         Dim n As Integer = 0
         Dim i As Integer = 0
         Dim Pac_shubetsu_old As String = "S"
@@ -441,10 +443,10 @@ Public Class DataUpdate
             ' included, ends up in it.
             firstarray(24) = Replace(Mid(InputString, 1, Len(InputString)), """", "")
             ' Standard is upper-cased and Package (field 17) is matched upper-cased, so unit
-            ' matching ignores case. Both are taken before blank fields become "-", so an empty
-            ' field is "" here.
-            Standard = firstarray(14).ToUpper
-            Package = firstarray(17)
+            ' matching ignores case. Both are taken before blank fields become "-". Replace gives
+            ' Nothing for an empty field, so & "" makes it "" here.
+            Standard = (firstarray(14) & "").ToUpper
+            Package = firstarray(17) & ""
             ''=====================================================================================
             ''空白項目について”-"か”0”に整える
 
@@ -485,13 +487,14 @@ Public Class DataUpdate
             ' characters, right to left, into strRange(1..iTmp), then prepends digits (or the
             ' full-width "．") to strRange(0). Example: Standard "500MG" with unit "MG" gives iTmp
             ' = 3, strRange(1..3) = "0", "0", "5", and strRange(0) = "500".
-            If iTmp = -1 Then
-                ' The unit does not appear in Standard, so the quantity is 1.
+            If iTmp = -1 Or Package = "" Then
+                ' The unit does not appear in Standard, or is blank, so the quantity is 1.
                 strRange(0) = "1"
             ElseIf iTmp = 1 Then
-                ' With one character before the unit, that character is taken as the quantity
-                ' whether or not it is a digit.
+                ' With one character before the unit, that character is the quantity when it is a
+                ' digit. Otherwise the quantity is 1, as in the branches below.
                 strRange(0) = Mid(Standard, 1, 1)
+                If Not IsNumeric(strRange(0)) Then strRange(0) = "1"
             ElseIf iTmp = 2 Then
                 n = 1
                 For i = 1 To 2
@@ -1225,7 +1228,8 @@ Public Class DataUpdate
                         strRange(0) = Mid(Standard, i, 1) + strRange(0)
                     End If
                 Next i
-                ' If Standard has no digit at all, strRange(0) stays "" and CDbl raises.
+                ' If Standard has no digit at all, the quantity is 1, as when the unit is missing.
+                If strRange(0) = "" Then strRange(0) = "1"
                 Pac_TotalNo = CDbl(strRange(0))
             Else
                 Pac_TotalNo = CDbl(strRange(0))
