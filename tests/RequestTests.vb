@@ -71,7 +71,7 @@ Public Class RequestTests
         For i = 0 To lines.Length - 1
             Dim l = lines(i), row = sh.CreateRow(i + 2)
             If CStr(l(0)) <> "" Then row.CreateCell(0).SetCellValue(CStr(l(0)))
-            row.CreateCell(1).SetCellValue(CStr(l(1)))
+            If CStr(l(1)) <> "" Then row.CreateCell(1).SetCellValue(CStr(l(1)))
             row.CreateCell(2).SetCellValue("販社")
             row.CreateCell(3).SetCellValue(CStr(l(2)))
             row.CreateCell(4).SetCellValue("-")
@@ -149,26 +149,31 @@ Public Class RequestTests
         Dim seen = Ui.Run(
             Sub()
                 Prepare()
-                ' X: two equal quotes and a higher one; Y: left blank by BBB; Z: added by BBB with its JAN
-                ' code only; 4909999999999: a product the master does not know, added by AAA.
+                ' X: two equal quotes and a higher one; Y: left blank by BBB; Z: added by BBB and CCC with its
+                ' JAN code only; G: added by CCC with its HOT code only; 4909999999999: a product the master
+                ' does not know, added by AAA.
                 Answer("AAA薬品", {"1111111010101", "4987000000011", "アムロA錠5mg", 10000, 9000}, {"2222222010101", "4987000000028", "ロサB錠50mg", 5000, 4500},
                        {"", "4909999999999", "新薬D錠10mg", 400, 300})
                 Answer("BBB商事", {"1111111010101", "4987000000011", "アムロA錠5mg", 10000, 9000}, {"2222222010101", "4987000000028", "ロサB錠50mg", 5000, Nothing},
                        {"", "4987000000042", "ゾルC錠0.25mg", 2500, 2000})
-                Answer("CCC卸", {"1111111010101", "4987000000011", "アムロA錠5mg", 10000, 9500}, {"2222222010101", "4987000000028", "ロサB錠50mg", 5000, 4600})
+                Answer("CCC卸", {"1111111010101", "4987000000011", "アムロA錠5mg", 10000, 9500}, {"2222222010101", "4987000000028", "ロサB錠50mg", 5000, 4600},
+                       {"", "4987000000042", "ゾルC錠0.25mg", 2500, 2100}, {"3333333010101", "", "アムロジピン錠5mg「G」", 2000, 1800})
                 Collect()
                 Assert.Equal(Today.ToString("yyyy/MM/dd") & " 集計", Mitumori2.My.MyProject.Forms.StartPage.lblCalcDate.Text)
             End Sub, "Yes", "OK")
         Assert.Equal(2, seen.Count)
-        ' Equal prices share rank 1 and the next price takes rank 3; the JAN-only line is priced on Z.
+        ' Equal prices share rank 1 and the next price takes rank 3; the JAN-only lines are priced on Z's one row.
         Assert.Equal("-|4909999999999|新薬D錠10mg|300|1|0.25||||||" & vbLf &
                      "1111111010101|4987000000011|アムロA錠5mg|9000|1|0.1|9000|1|0.1|9500|3|0.05" & vbLf &
                      "2222222010101|4987000000028|ロサB錠50mg|4500|1|0.1||||4600|2|0.08" & vbLf &
-                     "4444444010101|4987000000042|ゾルC錠0.25mg||||2000|1|0.2|||",
+                     "3333333010101|4987000000035|アムロジピン錠5mg「G」|||||||1800|1|0.1" & vbLf &
+                     "4444444010101|4987000000042|ゾルC錠0.25mg||||2000|1|0.2|2100|2|0.16",
                      Lines("SELECT HOT_Code, JAN_Code, Sales_Name, EstPrice_01, Rank_01, round(Ratio_01,4), EstPrice_02, Rank_02, round(Ratio_02,4), EstPrice_03, Rank_03, round(Ratio_03,4) FROM EstimateCalc ORDER BY HOT_Code"))
         Assert.Equal("P0001|AAA薬品" & vbLf & "P0002|BBB商事" & vbLf & "P0003|CCC卸", Lines("SELECT WSCode, WSNameRep FROM WSNameRep ORDER BY WSCode"))
         Assert.Equal(Today.ToString("yyyy/MM/dd"), Lines("SELECT DataDate FROM DataDate WHERE Class='CAL'"))
-        Assert.Equal("P0002|4444444010101|2000|1|5", Lines("SELECT WS_Code, HOT_Code, EstimatePrice, Rank, UnitProfit FROM EstimatePrice WHERE JAN_Code='4987000000042'"))
+        Assert.Equal("P0002|4444444010101|2000|1|5" & vbLf & "P0003|4444444010101|2100|2|4", Lines("SELECT WS_Code, HOT_Code, EstimatePrice, Rank, UnitProfit FROM EstimatePrice WHERE JAN_Code='4987000000042' ORDER BY WS_Code"))
+        ' A line known by its HOT code alone is one quote, not also a new product.
+        Assert.Equal("P0003|" & Today.ToString("yyyy/MM/dd"), Lines("SELECT WS_Code, CalcedDate FROM EstimatePrice WHERE HOT_Code='3333333010101'"))
     End Sub
 
     <Fact>

@@ -196,9 +196,9 @@ Public Class CollectFiles
         cmd.CommandText = "INSERT INTO EstimatePrice_Remain ( WS_Code, WS_Name, HOT_Code, JAN_Code, Distribution_Company, Sales_Name, Standard, Package, NHI, Pac_TotalNo, TT_NHI, EstimatePrice, ProfitRatio, Rank, CalcedDate ) SELECT EstimatePrice_TEMP.WS_Code, EstimatePrice_TEMP.WS_Name, EstimatePrice_TEMP.HOT_Code, EstimatePrice_TEMP.JAN_Code, EstimatePrice_TEMP.Distribution_Company, EstimatePrice_TEMP.Sales_Name, EstimatePrice_TEMP.Standard, EstimatePrice_TEMP.Package, EstimatePrice_TEMP.NHI, EstimatePrice_TEMP.Pac_TotalNo, EstimatePrice_TEMP.TT_NHI, EstimatePrice_TEMP.EstimatePrice, EstimatePrice_TEMP.ProfitRatio, EstimatePrice_TEMP.Rank,'" & Mid(StartPage.lblCalcDate.Text, 1, 10) & "' as CalDate FROM EstimatePrice_TEMP LEFT JOIN ProductMaster ON EstimatePrice_TEMP.HOT_Code = ProductMaster.HOT_Code WHERE (((ProductMaster.HOT_Code) Is Null));"
         cmd.ExecuteNonQuery()
 
-        ' Remain lines whose JAN_Code is in the master get the master's description. Unlike the
-        ' first insert there is no GROUP BY, so this adds one row per matching Remain line.
-        cmd.CommandText = "INSERT INTO EstimateCalc ( HOT_Code, JAN_Code, NHI_Code, GEFlag, Sales_Name, Comp_Name, Standard, Package, Pac_TotalNo, Pac_TotalUnit, NHI, TTNHI, Distribution_Company, Manufacture_Company, CalcedDate ) SELECT ProductMaster.HOT_Code, ProductMaster.JAN_Code, ProductMaster.NHI_Code, ProductMaster.GEFlag, ProductMaster.Sales_Name, ProductMaster.Comp_Name, ProductMaster.Standard, ProductMaster.Package, ProductMaster.Pac_TotalNo, ProductMaster.Pac_TotalUnit, ProductMaster.NHI, ProductMaster.TT_NHI, ProductMaster.Distribution_Company, ProductMaster.Manufacture_Company, '" & Mid(StartPage.lblCalcDate.Text, 1, 10) & "' as CalDate FROM EstimatePrice_Remain INNER JOIN ProductMaster ON EstimatePrice_Remain.JAN_Code = ProductMaster.JAN_Code;"
+        ' Remain lines whose JAN_Code is in the master get the master's description, one row per
+        ' product, and none for a product that already has its row from the HOT_Code insert above.
+        cmd.CommandText = "INSERT INTO EstimateCalc ( HOT_Code, JAN_Code, NHI_Code, GEFlag, Sales_Name, Comp_Name, Standard, Package, Pac_TotalNo, Pac_TotalUnit, NHI, TTNHI, Distribution_Company, Manufacture_Company, CalcedDate ) SELECT ProductMaster.HOT_Code, ProductMaster.JAN_Code, ProductMaster.NHI_Code, ProductMaster.GEFlag, ProductMaster.Sales_Name, ProductMaster.Comp_Name, ProductMaster.Standard, ProductMaster.Package, ProductMaster.Pac_TotalNo, ProductMaster.Pac_TotalUnit, ProductMaster.NHI, ProductMaster.TT_NHI, ProductMaster.Distribution_Company, ProductMaster.Manufacture_Company, '" & Mid(StartPage.lblCalcDate.Text, 1, 10) & "' as CalDate FROM EstimatePrice_Remain INNER JOIN ProductMaster ON EstimatePrice_Remain.JAN_Code = ProductMaster.JAN_Code WHERE ProductMaster.HOT_Code Not In (SELECT EstimatePrice_TEMP.HOT_Code FROM EstimatePrice_TEMP) GROUP BY ProductMaster.HOT_Code, ProductMaster.JAN_Code, ProductMaster.NHI_Code, ProductMaster.GEFlag, ProductMaster.Sales_Name, ProductMaster.Comp_Name, ProductMaster.Standard, ProductMaster.Package, ProductMaster.Pac_TotalNo, ProductMaster.Pac_TotalUnit, ProductMaster.NHI, ProductMaster.TT_NHI, ProductMaster.Distribution_Company, ProductMaster.Manufacture_Company;"
         cmd.ExecuteNonQuery()
 
         'A-1 
@@ -246,7 +246,7 @@ Public Class CollectFiles
 
 
         'NewRecord  
-        cmd.CommandText = "INSERT INTO EstimatePrice ( WS_Code, WS_Name, HOT_Code, JAN_Code, NHI_Code, GEFlag, Sales_Name, Comp_Name, Standard, Package, Pac_TotalNo, NHI, TT_NHI, Distribution_Company, Manufacture_Company, EstimatePrice, ProfitRatio, Rank, UnitProfit, CalcedDate ) SELECT EstimatePrice_TEMP.WS_Code, EstimatePrice_TEMP.WS_Name, EstimatePrice_TEMP.HOT_Code, EstimatePrice_TEMP.JAN_Code, '-' AS NHI_Code, '-' AS GE_Flag, EstimatePrice_TEMP.Sales_Name, '-' AS Comp_Name, EstimatePrice_TEMP.Standard, EstimatePrice_TEMP.Package, EstimatePrice_TEMP.Pac_TotalNo, 0 as B, 0 as A, EstimatePrice_TEMP.Distribution_Company, '-' AS Manufacture_Company, EstimatePrice_TEMP.EstimatePrice, 0 as PRatio, EstimatePrice_TEMP.Rank, 0 AS UnitProfit, '-' as CalDate FROM ProductMaster RIGHT JOIN EstimatePrice_TEMP ON ProductMaster.JAN_Code = EstimatePrice_TEMP.JAN_Code WHERE (((ProductMaster.JAN_Code) Is Null));"
+        cmd.CommandText = "INSERT INTO EstimatePrice ( WS_Code, WS_Name, HOT_Code, JAN_Code, NHI_Code, GEFlag, Sales_Name, Comp_Name, Standard, Package, Pac_TotalNo, NHI, TT_NHI, Distribution_Company, Manufacture_Company, EstimatePrice, ProfitRatio, Rank, UnitProfit, CalcedDate ) SELECT EstimatePrice_TEMP.WS_Code, EstimatePrice_TEMP.WS_Name, EstimatePrice_TEMP.HOT_Code, EstimatePrice_TEMP.JAN_Code, '-' AS NHI_Code, '-' AS GE_Flag, EstimatePrice_TEMP.Sales_Name, '-' AS Comp_Name, EstimatePrice_TEMP.Standard, EstimatePrice_TEMP.Package, EstimatePrice_TEMP.Pac_TotalNo, 0 as B, 0 as A, EstimatePrice_TEMP.Distribution_Company, '-' AS Manufacture_Company, EstimatePrice_TEMP.EstimatePrice, 0 as PRatio, EstimatePrice_TEMP.Rank, 0 AS UnitProfit, '-' as CalDate FROM ProductMaster RIGHT JOIN EstimatePrice_TEMP ON ProductMaster.JAN_Code = EstimatePrice_TEMP.JAN_Code WHERE (((ProductMaster.JAN_Code) Is Null) AND ((EstimatePrice_TEMP.HOT_Code) Not In (SELECT ProductMaster.HOT_Code FROM ProductMaster)));"
         cmd.ExecuteNonQuery()
 
         'UpdateProfit
@@ -679,7 +679,7 @@ Public Class CollectFiles
 
 
         'エクセル接続文字列作成
-        cndEx = New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & FilePathEX & "\" & FileName & "; Extended Properties=Excel 8.0;")
+        cndEx = New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & FilePathEX & "\" & FileName & "; Extended Properties=Excel 12.0 Xml;")
 
         'マクロ非実行で該当するブックを開く
         xlsApp = CreateObject("Excel.Application")

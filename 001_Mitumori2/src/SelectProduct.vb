@@ -538,13 +538,14 @@ Public Class SelectProduct
 
         Dim mstcon As OleDbConnection
         Dim SheetName As String
-        ' Excel files are read through the ACE provider. Excel itself is started only to learn the
-        ' first worksheet's name, so Excel must be installed.
+        ' Excel files are read through the ACE provider, an .xlsx file in the Excel 12.0 Xml format
+        ' and an .xls file in Excel 8.0. Excel itself is started only to learn the first worksheet's
+        ' name, so Excel must be installed.
         If FileType = "Ex" Then
             mstcon = New OleDbConnection( _
                 "Provider=Microsoft.ACE.OLEDB.12.0; " & _
                "Data Source=" & FileLocation & "\" & FileName & "; " & _
-               "Extended Properties=Excel 8.0;")
+               "Extended Properties=" & If(FileName.ToUpper.EndsWith(".XLSX"), "Excel 12.0 Xml;", "Excel 8.0;"))
 
             '↓↓　Excelのみ  使用　↓↓
 
