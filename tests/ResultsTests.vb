@@ -82,11 +82,16 @@ Public Class ResultsTests
                                                          F.UnitProfit.txtSearchKey.Text = "ロキソニン"
                                                          F.UnitProfit.rbnUnitProfit.Checked = True
                                                          F.UnitProfit.btnExcelOut.PerformClick()
+                                                         ' A character that a file name cannot hold becomes "_".
+                                                         Sql("UPDATE ProductMaster SET Code_Book = Code_Book || ' 1/2' WHERE Sales_Name = 'ロキソニン錠60mg'")
+                                                         F.UnitProfit.txtSearchKey.Text = "1/2"
+                                                         F.UnitProfit.btnExcelOut.PerformClick()
                                                          F.UnitProfit.btnBack.PerformClick()
                                                      End Sub)
                              F.SearchResult.btnUnitProfit.PerformClick()
-                         End Sub, "Yes", "OK")
+                         End Sub, "Yes", "OK", "Yes", "OK")
         Assert.Equal("Excel出力が完了しました。", seen(1))
+        Assert.Equal("見積結果 ： 単位利益順ソート、1/2で検索", Cell(Sheet("見積結果_単位利益順_1_2.xlsx"), "A1"))
         Dim sh = Sheet("見積結果_単位利益順_ロキソニン.xlsx")
         Assert.Equal({"包装", "薬価", "ロキソニン錠60mg", "100錠 PTP", "14.50"}, {Cell(sh, "F3"), Cell(sh, "G3"), Cell(sh, "C4"), Cell(sh, "F4"), Cell(sh, "G4").Trim()})
     End Sub
@@ -149,6 +154,12 @@ Public Class ResultsTests
                                                     d.txtProduct.Text = "ヨクイニン"
                                                     d.btnSearch.PerformClick()
                                                     Assert.Equal("Hitしませんでした。", d.lblHitCaution.Text)
+                                                    ' With no tally ticked, the export holds the product columns alone.
+                                                    c.chbData_01.Checked = False
+                                                    d.txtProduct.Text = "ロキソニン"
+                                                    d.btnSearch.PerformClick()
+                                                    d.btnExcelOut.PerformClick()
+                                                    Assert.Equal("ロキソニン錠60mg", Cell(Sheet("落札状況.xlsx"), "C5"))
                                                 Finally
                                                     d.btnBack.PerformClick()
                                                     c.btnBack.PerformClick()
@@ -156,7 +167,7 @@ Public Class ResultsTests
                                                 Assert.False(d.Visible)
                                             End Sub)
                   F.SearchResult.btnProductEstChange.PerformClick()
-              End Sub)
+              End Sub, "Yes", "OK")
     End Sub
 
     <Fact>

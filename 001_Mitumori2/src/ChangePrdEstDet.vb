@@ -773,7 +773,7 @@ Public Class ChangePrdEstDet
         xlsBook.Application.Visible = False
         Dim EXlineCount As Integer = 0
         Dim HeightCol1 As String
-        HeightCol1 = ""
+        HeightCol1 = "I"
         EXlineCount = EXlineCount + 1
         xlsSheet.Cells(EXlineCount, 1) = "見積集計結果"
         If ChangePrdEst.rbnWsMove.Checked = True Then
@@ -819,8 +819,8 @@ Public Class ChangePrdEstDet
         xlsSheet.Range(FN).MergeCells = True
 
         ' Date group n takes three columns starting at column 10 + 3(n-1): J–L, M–O, P–R, S–U,
-        ' V–X. HeightCol1 ends as the last column of the last group written and is used for
-        ' centring and borders.
+        ' V–X. HeightCol1 ends as the last column of the last group written, or I, the last product
+        ' column, when no date is checked, and is used for centring and borders.
         If CodeCount >= 1 Then
             FN = "J" & (EXlineCount - 1).ToString & ":L" & (EXlineCount - 1).ToString
             xlsSheet.Range(FN).MergeCells = True

@@ -382,9 +382,9 @@ Public Class UnitProfit
         If SKey = "" Then
             EXName = "\見積結果_" & strDisp & ".xlsx"
         Else
-            ' The search key goes into the file name as typed, so it may hold only characters that
-            ' Windows allows in file names.
-            EXName = "\見積結果_" & strDisp & "_" & SKey & ".xlsx"
+            ' The search key goes into the file name with each character that Windows does not
+            ' allow in file names turned into "_", so the key "1/2" gives "..._1_2.xlsx".
+            EXName = "\見積結果_" & strDisp & "_" & String.Join("_", SKey.Split("\/:*?""<>|".ToCharArray)) & ".xlsx"
         End If
 
         ' The folder in FilePathEX has to exist already, because SaveAs does not create folders.
